@@ -1,0 +1,2 @@
+Partial Class dsMitarbeiter
+End Class
