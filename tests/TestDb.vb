@@ -1,0 +1,37 @@
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' The test database: the connection string of the shipped App.config, and plain SQL for setting up and checking rows.
+''' </summary>
+Public Module TestDb
+
+    Public ReadOnly Property ConnectionString As String
+        Get
+            Return System.Configuration.ConfigurationManager.ConnectionStrings("SyveMex.My.MySettings.intrasell_daten_2_ConnectionString").ConnectionString
+        End Get
+    End Property
+
+    Public Function Execute(ByVal sql As String, ParamArray args() As Object) As Integer
+        Using conn As New MySqlConnection(ConnectionString), cmd As MySqlCommand = MakeCommand(conn, sql, args)
+            conn.Open()
+            Return cmd.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Public Function Scalar(ByVal sql As String, ParamArray args() As Object) As Object
+        Using conn As New MySqlConnection(ConnectionString), cmd As MySqlCommand = MakeCommand(conn, sql, args)
+            conn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Parameters are named @p0, @p1, ... in the order given.</summary>
+    Private Function MakeCommand(ByVal conn As MySqlConnection, ByVal sql As String, ByVal args() As Object) As MySqlCommand
+        Dim cmd As New MySqlCommand(sql, conn)
+        For i As Integer = 0 To args.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, args(i))
+        Next
+        Return cmd
+    End Function
+
+End Module
