@@ -146,17 +146,17 @@ Public Class PopUp
     Public Sub RequestCommandsNow()
 
         ' Neu is always sent first, before any Print or Abschliessen for the same Typ and Nummer.
-        RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Neu, .Typ = Typ, .Nummer = Nummer})
+        ModuleGlobal.RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Neu, .Typ = Typ, .Nummer = Nummer})
 
         Dim print = VarValue_DefaultBool(ONLINE_ORDERS_SOFORT_DRUCKEN, True)
         cbSofortDruck.Checked = print
         If print Then
-            RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Print, .Typ = Typ, .Nummer = Nummer})
+            ModuleGlobal.RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Print, .Typ = Typ, .Nummer = Nummer})
         End If
 
         Dim close = VarValue_DefaultBool(ONLINE_ORDERS_SOFORT_ABSCHLIESSEN, False)
         cbSofortAbschliessen.Checked = close
-        If close Then RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Abschliessen, .Typ = Typ, .Nummer = Nummer})
+        If close Then ModuleGlobal.RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Abschliessen, .Typ = Typ, .Nummer = Nummer})
 
     End Sub
 
@@ -168,12 +168,12 @@ Public Class PopUp
         If close Then Return
         Dim close2 = VarValue_DefaultBool(ONLINE_ORDERS_SOFORT_ABSCHLIESSEN_NACH_ZEIT, True)
         cbSofortAbschliessenNachZeit.Checked = close2
-        If close2 Then RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Abschliessen, .Typ = Typ, .Nummer = Nummer})
+        If close2 Then ModuleGlobal.RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Abschliessen, .Typ = Typ, .Nummer = Nummer})
 
     End Sub
 
     Private Sub ButtonAnsehen_Click(sender As Object, e As EventArgs) Handles ButtonAnsehen.Click
-        RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Open, .Typ = Typ, .Nummer = Nummer})
+        ModuleGlobal.RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Open, .Typ = Typ, .Nummer = Nummer})
     End Sub
 
     Private Sub ButtonAbbrechen_Click(sender As Object, e As EventArgs) Handles ButtonAbbrechen.Click
@@ -183,7 +183,7 @@ Public Class PopUp
     End Sub
 
     Private Sub ButtonPrint_Click(sender As Object, e As EventArgs) Handles ButtonPrint.Click
-        RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Print, .Typ = Typ, .Nummer = Nummer})
+        ModuleGlobal.RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Print, .Typ = Typ, .Nummer = Nummer})
     End Sub
 
     Private Sub Button15Min_Click(sender As Object, e As EventArgs) Handles Button15Min.Click
@@ -243,7 +243,7 @@ Public Class PopUp
             ' The status is set directly to storniert before the Absagen command is queued.
             RequestCommandDirekt(New IntraSellVorgangStatusCommand() With {
                     .command = IntraSellCommands.Status, .Typ = Typ, .Nummer = Nummer, .Status = "storniert"})
-            RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Absagen, .Typ = Typ, .Nummer = Nummer})
+            ModuleGlobal.RequestCommand(New IntraSellVorgangCommand() With {.command = IntraSellCommands.Absagen, .Typ = Typ, .Nummer = Nummer})
             If VarValue_DefaultBool(POPUP_AUTOMATISCH_SCHLIESSEN, True) Then Close()
         Catch ex As Exception
             HandleAppError(ex, "ButtonAbsagen_Click", True)
