@@ -551,7 +551,7 @@ Partial Public Class dsVorgaenge
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Add_buchvorgang_artikelRow(ByVal row As _buchvorgang_artikelRow)
+        Public Overloads Sub Add_buchvorgang_artikelRow(ByVal row As _buchvorgang_artikelRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -139,7 +139,7 @@ Namespace dsArtikelTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `grartikel-itemtrackinghistory` WHERE ((`ID` = @Original_ID) AND (("& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `grartikel-itemtrackinghistory` WHERE ((`ID` = @Original_ID) AND ("& _ 
                 "(@IsNull_Barcode = 1 AND `Barcode` IS NULL) OR (`Barcode` = @Original_Barcode)) "& _ 
                 "AND ((@IsNull_SerienNrOriginal = 1 AND `SerienNrOriginal` IS NULL) OR (`SerienNr"& _ 
                 "Original` = @Original_SerienNrOriginal)) AND ((@IsNull_Referenz = 1 AND `Referen"& _ 
