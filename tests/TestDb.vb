@@ -1,5 +1,8 @@
 Imports MySql.Data.MySqlClient
 
+' The tests share one database and the program's one connection: they run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The test database: the connection string of the shipped App.config, and plain SQL for setting up and checking rows.
 ''' </summary>

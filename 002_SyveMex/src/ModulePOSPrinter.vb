@@ -29,12 +29,13 @@ Module ModulePOSPrinter
 
     Public Function SqlToText(sql As String, Optional maxPrintRows As Integer = 50) As String
         Dim result As String = ""
-        Dim rs As Object = sql
+        Dim rs As Object = ModuleCommons.OpenRecordset(sql)
         Dim row = 0
         While rs.read() And row < maxPrintRows
             result += CStr(rs(0)) & Environment.NewLine
             row += 1
         End While
+        rs.Close()
 
         Return result
     End Function

@@ -234,6 +234,7 @@ CREATE TABLE lagerlagerbuchung (
 
 CREATE TABLE `grartikel-itemtrackinghistory` (
   ID INT NOT NULL AUTO_INCREMENT,
+  ArtNr INT,
   Barcode VARCHAR(50),
   SerienNrOriginal VARCHAR(50),
   Referenz VARCHAR(50),
@@ -495,7 +496,7 @@ CREATE TABLE `ofadressen-settings` (
   Kundengruppe VARCHAR(50),
   Preisliste VARCHAR(50),
   language_code VARCHAR(3),
-  FirmenKontoId INT,
+  FirmenKontoId INT UNSIGNED,
   PRIMARY KEY (Id)
 );
 

@@ -1,0 +1,215 @@
+Imports System.IO
+Imports Microsoft.VisualBasic.FileIO
+
+''' <summary>
+''' The main form: connects, signs in, runs the task queue and opens each job from its menu.
+''' </summary>
+Public Class Main
+
+	Private ReadOnly settings As New ClassSettings
+
+	Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+		Try
+			SetConnection(My.Settings.intrasell_daten_2_ConnectionString)
+			AddHandler SyveMex_Base.ModuleGlobal.CommandRequestEvent, AddressOf CommandRequested
+			ModuleStyle.StyleForm(Me)
+			ModuleStyle.StyleMenu(MenuStrip1)
+			Login.ShowDialog(Me)
+			TimerTasks.Start()
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
+#Region "Tasks"
+	Private Sub TimerTasks_Tick(sender As Object, e As EventArgs) Handles TimerTasks.Tick
+		' Only a PC with a signature unit (local setting SIGNATUREINHEIT = 1) carries the queued tasks out.
+		ExecuteTasks(settings.Read("SIGNATUREINHEIT") = "1")
+	End Sub
+
+	''' <summary>
+	''' Stands in for the client that carries document commands out: loads the command's document and logs both.
+	''' </summary>
+	Public Sub CommandRequested(ByVal cmd As IntraSellCommand)
+		Dim vorgangCmd = TryCast(cmd, IntraSellVorgangCommand)
+		If vorgangCmd Is Nothing Then
+			WriteLog("Command: " & cmd.Serialize())
+			Exit Sub
+		End If
+
+		Dim ta As New dsVorgaengeTableAdapters.buchvorgangTableAdapter
+		Dim ds As New dsVorgaenge
+		ta.Fill(ds.buchvorgang)
+		Dim row = ds.buchvorgang.FindByNummerTyp(vorgangCmd.Nummer, vorgangCmd.Typ)
+		Dim vorgang As String = If(row Is Nothing, vorgangCmd.Typ & "-" & vorgangCmd.Nummer & " (nicht gefunden)", New VorgangInBearbeitung(row).ToString())
+		WriteLog("Command " & vorgangCmd.command.ToString() & " für Vorgang " & vorgang)
+	End Sub
+#End Region
+
+#Region "Programm"
+	Private Sub LogToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LogToolStripMenuItem.Click
+		Log.Show()
+	End Sub
+
+	Private Sub VerbindungToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VerbindungToolStripMenuItem.Click
+		Try
+			Dim connString As String = InputBox("Verbindungszeichenfolge", "Verbindung ändern", My.Settings.intrasell_daten_2_ConnectionString)
+			If connString = "" Then Exit Sub
+			AppConfigFileSettings.UpdateAppSettings("SyveMex.My.MySettings.intrasell_daten_2_ConnectionString", connString)
+			ResetConnection(connString, True)
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
+	Private Sub DatenbankdateiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DatenbankdateiToolStripMenuItem.Click
+		Try
+			MsgBox(IntraSell_AccessAutomation.GetDatabaseName(My.Settings.intrasell_mdb_filename))
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+#End Region
+
+#Region "Lager und Verkauf"
+	Private Sub VerkaufsstatistikToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VerkaufsstatistikToolStripMenuItem.Click
+		VorgangStat.Show()
+	End Sub
+
+	Private Sub BestellungToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BestellungToolStripMenuItem.Click
+		Dim vorgang As String = InputBox("Vorgang (Typ-Nummer)", "Online-Bestellung", "AU-1")
+		If Not vorgang.Contains("-") Then Exit Sub
+		Dim transportMethode As String = InputBox("Transportmethode", "Online-Bestellung", "Zustellung " & Now.ToString())
+		PopUp.ShowPopUp("IntraSell", vorgang, vorgang.Split("-")(0), CInt(vorgang.Split("-")(1)), transportMethode, Nothing)
+	End Sub
+
+	Private Sub BestellfehlerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BestellfehlerToolStripMenuItem.Click
+		Dim fehler As String = InputBox("Fehlermeldung", "Bestellfehler")
+		If fehler <> "" Then PopUp.ShowError("IntraSell", "", fehler, Nothing)
+	End Sub
+#End Region
+
+#Region "Drucker und Kassa"
+	Private Sub DateiDruckenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DateiDruckenToolStripMenuItem.Click
+		Try
+			Dim fenster As New OpenFileDialog
+			If fenster.ShowDialog() = DialogResult.OK Then PrintFile(fenster.FileName)
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
+	Private Sub ZeilenvorschubToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ZeilenvorschubToolStripMenuItem.Click
+		Try
+			PrintLineFeed()
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
+	Private Sub LogoDruckenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LogoDruckenToolStripMenuItem.Click
+		Try
+			PrintLogo()
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
+	Private Sub QRCodeDruckenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QRCodeDruckenToolStripMenuItem.Click
+		Try
+			Dim vorgang As String = InputBox("Vorgang (Typ-Nummer)", "QR-Code drucken")
+			If vorgang.Contains("-") Then PrintQRCode(vorgang.Split("-")(0), CInt(vorgang.Split("-")(1)))
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
+	Private Sub SqlAlsTextToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SqlAlsTextToolStripMenuItem.Click
+		Try
+			Dim sql As String = InputBox("SQL", "SQL als Text")
+			If sql <> "" Then MsgBox(SqlToText(sql))
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
+	Private Sub BelegRegistrierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BelegRegistrierenToolStripMenuItem.Click
+		Try
+			Dim vorgang As String = InputBox("Vorgang (Typ-Nummer)", "Vorgang registrieren")
+			If Not vorgang.Contains("-") Then Exit Sub
+			Dim fenster As New OpenFileDialog With {.Title = "Druckdatei"}
+			If fenster.ShowDialog() = DialogResult.OK Then RegKassaUeberleitung(vorgang.Split("-")(0), CInt(vorgang.Split("-")(1)), fenster.FileName)
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
+	Private Sub KassaVerwaltungToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KassaVerwaltungToolStripMenuItem.Click
+		Try
+			KassaVerwaltung(Me)
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+#End Region
+
+#Region "Daten"
+	Private Sub ArtikelExportierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArtikelExportierenToolStripMenuItem.Click
+		Try
+			Dim fenster As New SaveFileDialog With {.Filter = "CSV|*.csv"}
+			If fenster.ShowDialog() = DialogResult.OK Then File.WriteAllText(fenster.FileName, ExportArtikelCSV())
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' Reads a file in ExportArtikelCSV's format: ArtNr;Barcode;Bezeichnung;delivery price gross;gross price;MWST;Kategorie;Beschreibung;"Modifikationen".
+	''' </summary>
+	Private Sub ArtikelImportierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArtikelImportierenToolStripMenuItem.Click
+		Try
+			Dim fenster As New OpenFileDialog With {.Filter = "CSV|*.csv"}
+			If fenster.ShowDialog() <> DialogResult.OK Then Exit Sub
+			For Each f As String() In LeseCsv(fenster.FileName)
+				ImportiereArtikel("CSV", f(0), f(2), f(6), CDec(f(3)), CDec(f(4)), CDec(f(5)), f(1), f(7), True, True, f(8), True, True)
+			Next
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
+	Private Function LeseCsv(ByVal filename As String) As List(Of String())
+		Dim zeilen As New List(Of String())
+		Using parser As New TextFieldParser(filename) With {.Delimiters = {";"}, .HasFieldsEnclosedInQuotes = True}
+			While Not parser.EndOfData
+				zeilen.Add(parser.ReadFields())
+			End While
+		End Using
+		Return zeilen
+	End Function
+
+	Private Sub DokumenteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DokumenteToolStripMenuItem.Click
+		Dim tabelle As String = InputBox("Tabellenname", "Dokumente", "ofadressen")
+		If tabelle = "" Then Exit Sub
+		Dim dokumente As New ucDokumente With {.TabelleName = tabelle, .FilterString = InputBox("Filter", "Dokumente", "IDNR=1"), .Dock = DockStyle.Fill}
+		Dim fenster As New Form With {.Text = "Dokumente: " & tabelle & " " & dokumente.FilterString}
+		fenster.Controls.Add(dokumente)
+		dokumente.LadeDaten()
+		fenster.Show()
+	End Sub
+
+	Private Sub ArchivEntpackenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArchivEntpackenToolStripMenuItem.Click
+		Dim fenster As New OpenFileDialog With {.Filter = "ZIP|*.zip"}
+		If fenster.ShowDialog() <> DialogResult.OK Then Exit Sub
+		Dim ordner As String = InputBox("Zielordner", "Archiv entpacken", Path.GetDirectoryName(fenster.FileName))
+		If ordner <> "" Then ExtractZipFile(fenster.FileName, InputBox("Kennwort (leer: keines)", "Archiv entpacken"), ordner)
+	End Sub
+#End Region
+
+	Private Sub FarbpaletteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FarbpaletteToolStripMenuItem.Click
+		Dim fenster As New Form With {.Text = "Farbpalette"}
+		fenster.Controls.Add(New ucColorPalette With {.Dock = DockStyle.Fill})
+		fenster.Show()
+	End Sub
+
+End Class

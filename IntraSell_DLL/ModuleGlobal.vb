@@ -1,0 +1,3 @@
+Public Module ModuleGlobal
+
+End Module
