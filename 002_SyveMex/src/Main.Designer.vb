@@ -40,6 +40,7 @@ Partial Class Main
 		Me.DatenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
 		Me.ArtikelExportierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
 		Me.ArtikelImportierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+		Me.KundenImportierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
 		Me.DokumenteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
 		Me.ArchivEntpackenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
 		Me.ExtrasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -147,7 +148,7 @@ Partial Class Main
 		'
 		'DatenToolStripMenuItem
 		'
-		Me.DatenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArtikelExportierenToolStripMenuItem, Me.ArtikelImportierenToolStripMenuItem, Me.DokumenteToolStripMenuItem, Me.ArchivEntpackenToolStripMenuItem})
+		Me.DatenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArtikelExportierenToolStripMenuItem, Me.ArtikelImportierenToolStripMenuItem, Me.KundenImportierenToolStripMenuItem, Me.DokumenteToolStripMenuItem, Me.ArchivEntpackenToolStripMenuItem})
 		Me.DatenToolStripMenuItem.Name = "DatenToolStripMenuItem"
 		Me.DatenToolStripMenuItem.Text = "Da&ten"
 		'
@@ -160,6 +161,11 @@ Partial Class Main
 		'
 		Me.ArtikelImportierenToolStripMenuItem.Name = "ArtikelImportierenToolStripMenuItem"
 		Me.ArtikelImportierenToolStripMenuItem.Text = "Artikel importieren"
+		'
+		'KundenImportierenToolStripMenuItem
+		'
+		Me.KundenImportierenToolStripMenuItem.Name = "KundenImportierenToolStripMenuItem"
+		Me.KundenImportierenToolStripMenuItem.Text = "Kunden importieren"
 		'
 		'DokumenteToolStripMenuItem
 		'
@@ -223,6 +229,7 @@ Partial Class Main
 	Friend WithEvents DatenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents ArtikelExportierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents ArtikelImportierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents KundenImportierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents DokumenteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents ArchivEntpackenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents ExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

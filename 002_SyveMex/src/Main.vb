@@ -178,6 +178,21 @@ Public Class Main
 		End Try
 	End Sub
 
+	''' <summary>
+	''' One customer a line, in CreateOrUpdateCustomer's parameter order from ExtSystem to Preisliste.
+	''' </summary>
+	Private Sub KundenImportierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KundenImportierenToolStripMenuItem.Click
+		Try
+			Dim fenster As New OpenFileDialog With {.Filter = "CSV|*.csv"}
+			If fenster.ShowDialog() <> DialogResult.OK Then Exit Sub
+			For Each f As String() In LeseCsv(fenster.FileName)
+				CreateOrUpdateCustomer(f(0), f(1), f(2), f(3), f(4), f(5), CInt(f(6)), f(7), f(8), f(9), f(10), f(11), f(12), f(13), f(14))
+			Next
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
+	End Sub
+
 	Private Function LeseCsv(ByVal filename As String) As List(Of String())
 		Dim zeilen As New List(Of String())
 		Using parser As New TextFieldParser(filename) With {.Delimiters = {";"}, .HasFieldsEnclosedInQuotes = True}
