@@ -1,0 +1,66 @@
+Imports System.IO
+
+''' <summary>
+''' The program's POS printing and cash-register routines (ModulePOSPrinter) on the stand-in register.
+''' </summary>
+Public Class PosRegisterTests
+
+    Public Sub New()
+        SyveMex_Base.ModuleGlobal.SetConnection(TestDb.ConnectionString)
+        Global.SyveMex.My.MySettings.Default("intrasell_daten_2_ConnectionString") = TestDb.ConnectionString
+    End Sub
+
+    ''' <summary>Runs the action while a timer closes every message box it opens.</summary>
+    Private Shared Sub MitMeldungenSchliessen(ByVal action As Action)
+        Using timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                           If f.GetType().Name = "MessageBoxForm" Then f.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RegKassaUeberleitung_FillsThePrintFileFromTheDocument()
+        TestDb.Execute("delete from buchvorgang where Typ = 'AR' and Nummer = 97101")
+        TestDb.Execute("delete from `buchvorgang-artikel` where Typ = 'AR' and Nummer = 97101")
+        TestDb.Execute("delete from grartikel where ArtNr = 97101")
+        TestDb.Execute("insert into grartikel (ArtNr, Bezeichnung, Beschreibung) values (97101, 'Pizza', 'mit Käse')")
+        TestDb.Execute("insert into buchvorgang (Typ, Nummer, KundNr, Datum, SummeBrutto) values ('AR', 97101, 0, '2026-12-01 12:00:00', 24)")
+        TestDb.Execute("insert into `buchvorgang-artikel` (Typ, Nummer, ArtNr, Bezeichnung, Stk, Preis_Netto, Preis_Brutto) values ('AR', 97101, 97101, 'Pizza', 2, 10, 12)")
+        Dim druckdatei As String = Path.GetTempFileName()
+        File.WriteAllText(druckdatei, "Beleg [QRCODE_TEXT]|[QRCODE]|[Bemerkung]")
+        Try
+            SyveMex.ModulePOSPrinter.RegKassaUeberleitung("AR", 97101, druckdatei)
+
+            Dim signatur As String = "KASSE1_97101_2026-12-01T12:00:00_24.00_0.00_0.00_0.00_0.00"
+            Assert.Equal("Beleg " & signatur & "|" & signatur & "|", File.ReadAllText(druckdatei))
+        Finally
+            File.Delete(druckdatei)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Monatsbeleg_OfTheRegister_BecomesAClosedARDocument()
+        Using main As New Form
+            main.Show()
+            SyveMex.ModulePOSPrinter.KassaVerwaltung(main)
+            Dim verwaltung As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Text = "Kassaverwaltung")
+            MitMeldungenSchliessen(Sub() CType(verwaltung.Controls(0), Button).PerformClick())
+            verwaltung.Close()
+        End Using
+
+        Dim nummer As Long = CLng(File.ReadAllLines("Registrierkassa.journal").Last().Split("_"c)(1))
+        Assert.Equal(1L, TestDb.Scalar("select count(*) from buchvorgang where Typ = 'AR' and Nummer = @p0 and Abgeschlossen = 1 and KundNr = 0", nummer))
+        TestDb.Execute("delete from buchvorgang where Typ = 'AR' and Nummer = @p0", nummer)
+    End Sub
+
+    <Fact>
+    Public Sub SqlToText_ReadsTheRowsOfTheQuery_UpToMaxPrintRows()
+        Assert.Equal("a" & Environment.NewLine & "b" & Environment.NewLine, SyveMex.ModulePOSPrinter.SqlToText("select 'a' union all select 'b' union all select 'c'", 2))
+    End Sub
+
+End Class
