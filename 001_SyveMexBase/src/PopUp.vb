@@ -121,7 +121,7 @@ Public Class PopUp
         Try
 
             Dim pop = New PopUp With {
-            .ExtSystem = extSystem & " order: " & ExtSystemOrderId}
+            .ExtSystem = extSystem & " order: " & ExtSystemOrderId, .RequestCommands = False}
 
             pop.DisableActions()
             pop.TopMost = True

@@ -14,11 +14,17 @@ Public Class Main
 			AddHandler SyveMex_Base.ModuleGlobal.CommandRequestEvent, AddressOf CommandRequested
 			ModuleStyle.StyleForm(Me)
 			ModuleStyle.StyleMenu(MenuStrip1)
-			Login.ShowDialog(Me)
-			TimerTasks.Start()
 		Catch ex As Exception
 			HandleAppError(ex)
 		End Try
+	End Sub
+
+	''' <summary>
+	''' Sign-in once Main is shown (the splash screen is gone by then), then the task queue starts.
+	''' </summary>
+	Private Sub Main_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+		Login.ShowDialog(Me)
+		TimerTasks.Start()
 	End Sub
 
 #Region "Tasks"
@@ -37,10 +43,13 @@ Public Class Main
 			Exit Sub
 		End If
 
-		Dim ta As New dsVorgaengeTableAdapters.buchvorgangTableAdapter
-		Dim ds As New dsVorgaenge
-		ta.Fill(ds.buchvorgang)
-		Dim row = ds.buchvorgang.FindByNummerTyp(vorgangCmd.Nummer, vorgangCmd.Typ)
+		Dim vorgaenge As New dsVorgaenge.buchvorgangDataTable
+		Using da As New MySql.Data.MySqlClient.MySqlDataAdapter("SELECT * FROM buchvorgang WHERE Typ = @Typ AND Nummer = @Nummer", CurrentDB)
+			da.SelectCommand.Parameters.AddWithValue("Typ", vorgangCmd.Typ)
+			da.SelectCommand.Parameters.AddWithValue("Nummer", vorgangCmd.Nummer)
+			da.Fill(vorgaenge)
+		End Using
+		Dim row = vorgaenge.FindByNummerTyp(vorgangCmd.Nummer, vorgangCmd.Typ)
 		Dim vorgang As String = If(row Is Nothing, vorgangCmd.Typ & "-" & vorgangCmd.Nummer & " (nicht gefunden)", New VorgangInBearbeitung(row).ToString())
 		WriteLog("Command " & vorgangCmd.command.ToString() & " für Vorgang " & vorgang)
 	End Sub
@@ -57,6 +66,7 @@ Public Class Main
 			If connString = "" Then Exit Sub
 			AppConfigFileSettings.UpdateAppSettings("SyveMex.My.MySettings.intrasell_daten_2_ConnectionString", connString)
 			ResetConnection(connString, True)
+			My.Settings("intrasell_daten_2_ConnectionString") = connString
 		Catch ex As Exception
 			HandleAppError(ex)
 		End Try
@@ -169,13 +179,16 @@ Public Class Main
 	Private Sub ArtikelImportierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArtikelImportierenToolStripMenuItem.Click
 		Try
 			Dim fenster As New OpenFileDialog With {.Filter = "CSV|*.csv"}
-			If fenster.ShowDialog() <> DialogResult.OK Then Exit Sub
-			For Each f As String() In LeseCsv(fenster.FileName)
-				ImportiereArtikel("CSV", f(0), f(2), f(6), CDec(f(3)), CDec(f(4)), CDec(f(5)), f(1), f(7), True, True, f(8), True, True)
-			Next
+			If fenster.ShowDialog() = DialogResult.OK Then ArtikelAusCsv(fenster.FileName)
 		Catch ex As Exception
 			HandleAppError(ex)
 		End Try
+	End Sub
+
+	Friend Shared Sub ArtikelAusCsv(ByVal filename As String)
+		For Each f As String() In LeseCsv(filename)
+			ImportiereArtikel("CSV", f(0), f(2), f(6), CDec(f(3)), CDec(f(4)), CDec(f(5)), f(1), f(7), True, True, f(8), True, True)
+		Next
 	End Sub
 
 	''' <summary>
@@ -193,7 +206,7 @@ Public Class Main
 		End Try
 	End Sub
 
-	Private Function LeseCsv(ByVal filename As String) As List(Of String())
+	Private Shared Function LeseCsv(ByVal filename As String) As List(Of String())
 		Dim zeilen As New List(Of String())
 		Using parser As New TextFieldParser(filename) With {.Delimiters = {";"}, .HasFieldsEnclosedInQuotes = True}
 			While Not parser.EndOfData
@@ -214,10 +227,14 @@ Public Class Main
 	End Sub
 
 	Private Sub ArchivEntpackenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArchivEntpackenToolStripMenuItem.Click
-		Dim fenster As New OpenFileDialog With {.Filter = "ZIP|*.zip"}
-		If fenster.ShowDialog() <> DialogResult.OK Then Exit Sub
-		Dim ordner As String = InputBox("Zielordner", "Archiv entpacken", Path.GetDirectoryName(fenster.FileName))
-		If ordner <> "" Then ExtractZipFile(fenster.FileName, InputBox("Kennwort (leer: keines)", "Archiv entpacken"), ordner)
+		Try
+			Dim fenster As New OpenFileDialog With {.Filter = "ZIP|*.zip"}
+			If fenster.ShowDialog() <> DialogResult.OK Then Exit Sub
+			Dim ordner As String = InputBox("Zielordner", "Archiv entpacken", Path.GetDirectoryName(fenster.FileName))
+			If ordner <> "" Then ExtractZipFile(fenster.FileName, InputBox("Kennwort (leer: keines)", "Archiv entpacken"), ordner)
+		Catch ex As Exception
+			HandleAppError(ex)
+		End Try
 	End Sub
 #End Region
 

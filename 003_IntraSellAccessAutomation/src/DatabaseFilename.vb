@@ -16,7 +16,7 @@ Public Module DatabaseFilename
 
         ' GetDirectoryName turns the CodeBase URI's slashes into backslashes, leaving a "file:\"
         ' prefix to strip.
-        folder = folder.Replace("file:\", "")
+        folder = folder.Replace("file:\", "").Replace("file:", "")
 
         Dim filename As String = folder + relativeOrAbsolutePath
 
