@@ -7,8 +7,7 @@ Public Class DsVorgaengeTests
     Private Shared ReadOnly Rnd As New Random()
 
     Public Sub New()
-        ' Mono's settings provider does not read connectionStrings, so the adapters would get the default value.
-        Global.SyveMex.My.MySettings.Default("intrasell_daten_2_ConnectionString") = TestDb.ConnectionString
+        TestDb.Verbinden()
     End Sub
 
     <Fact>

@@ -10,7 +10,7 @@ Public Class ImportExportTests
     Private Shared ReadOnly Rnd As New Random()
 
     Public Sub New()
-        SyveMex_Base.ModuleGlobal.SetConnection(TestDb.ConnectionString)
+        TestDb.Verbinden()
     End Sub
 
     Private Shared Sub LoescheArtikel(ByVal kategorie As String)

@@ -16,8 +16,7 @@ Public Class PopUpTests
     Private tasksAtCommand As Long
 
     Public Sub New()
-        SyveMex_Base.ModuleGlobal.SetConnection(TestDb.ConnectionString)
-        Global.SyveMex.My.MySettings.Default("intrasell_daten_2_ConnectionString") = TestDb.ConnectionString
+        TestDb.Verbinden()
         Clean()
         AddHandler SyveMex_Base.ModuleGlobal.CommandRequestEvent, AddressOf OnCommand
     End Sub

@@ -6,8 +6,7 @@ Imports System.IO
 Public Class PosRegisterTests
 
     Public Sub New()
-        SyveMex_Base.ModuleGlobal.SetConnection(TestDb.ConnectionString)
-        Global.SyveMex.My.MySettings.Default("intrasell_daten_2_ConnectionString") = TestDb.ConnectionString
+        TestDb.Verbinden()
     End Sub
 
     ''' <summary>Runs the action while a timer closes every message box it opens.</summary>

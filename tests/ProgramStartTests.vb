@@ -6,7 +6,7 @@ Imports System.Globalization
 Public Class ProgramStartTests
 
     Public Sub New()
-        SyveMex_Base.ModuleGlobal.SetConnection(TestDb.ConnectionString)
+        TestDb.Verbinden()
     End Sub
 
     <Fact>

@@ -6,7 +6,7 @@ Public Class TaskQueueTests
     Private received As New List(Of IntraSellCommand)
 
     Public Sub New()
-        SyveMex_Base.ModuleGlobal.SetConnection(TestDb.ConnectionString)
+        TestDb.Verbinden()
         TestDb.Execute("delete from tasks")
     End Sub
 

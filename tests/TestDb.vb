@@ -28,6 +28,15 @@ Public Module TestDb
         End Using
     End Function
 
+    ''' <summary>
+    ''' Connects the program's shared connection to the test database, as the program's start does, and points the
+    ''' typed TableAdapters at it (Mono's settings provider reads no connectionStrings section in the test host).
+    ''' </summary>
+    Public Sub Verbinden()
+        SyveMex_Base.ModuleGlobal.SetConnection(ConnectionString)
+        Global.SyveMex.My.MySettings.Default("intrasell_daten_2_ConnectionString") = ConnectionString
+    End Sub
+
     ''' <summary>Parameters are named @p0, @p1, ... in the order given.</summary>
     Private Function MakeCommand(ByVal conn As MySqlConnection, ByVal sql As String, ByVal args() As Object) As MySqlCommand
         Dim cmd As New MySqlCommand(sql, conn)

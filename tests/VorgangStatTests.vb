@@ -4,8 +4,7 @@
 Public Class VorgangStatTests
 
     Public Sub New()
-        SyveMex_Base.ModuleGlobal.SetConnection(TestDb.ConnectionString)
-        Global.SyveMex.My.MySettings.Default("intrasell_daten_2_ConnectionString") = TestDb.ConnectionString
+        TestDb.Verbinden()
     End Sub
 
     <Fact>
