@@ -24,6 +24,9 @@ Partial Class Main
 		Me.LogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
 		Me.VerbindungToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
 		Me.DatenbankdateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+		Me.LagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+		Me.LagerorteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+		Me.LagerbuchungToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
 		Me.VerkaufToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
 		Me.VerkaufsstatistikToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
 		Me.BestellungToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -51,7 +54,7 @@ Partial Class Main
 		'
 		'MenuStrip1
 		'
-		Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProgrammToolStripMenuItem, Me.VerkaufToolStripMenuItem, Me.DruckerToolStripMenuItem, Me.KassaToolStripMenuItem, Me.DatenToolStripMenuItem, Me.ExtrasToolStripMenuItem})
+		Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProgrammToolStripMenuItem, Me.LagerToolStripMenuItem, Me.VerkaufToolStripMenuItem, Me.DruckerToolStripMenuItem, Me.KassaToolStripMenuItem, Me.DatenToolStripMenuItem, Me.ExtrasToolStripMenuItem})
 		Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
 		Me.MenuStrip1.Name = "MenuStrip1"
 		Me.MenuStrip1.Size = New System.Drawing.Size(784, 24)
@@ -77,6 +80,22 @@ Partial Class Main
 		'
 		Me.DatenbankdateiToolStripMenuItem.Name = "DatenbankdateiToolStripMenuItem"
 		Me.DatenbankdateiToolStripMenuItem.Text = "Datenbankdatei"
+		'
+		'LagerToolStripMenuItem
+		'
+		Me.LagerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LagerorteToolStripMenuItem, Me.LagerbuchungToolStripMenuItem})
+		Me.LagerToolStripMenuItem.Name = "LagerToolStripMenuItem"
+		Me.LagerToolStripMenuItem.Text = "&Lager"
+		'
+		'LagerorteToolStripMenuItem
+		'
+		Me.LagerorteToolStripMenuItem.Name = "LagerorteToolStripMenuItem"
+		Me.LagerorteToolStripMenuItem.Text = "Lagerorte"
+		'
+		'LagerbuchungToolStripMenuItem
+		'
+		Me.LagerbuchungToolStripMenuItem.Name = "LagerbuchungToolStripMenuItem"
+		Me.LagerbuchungToolStripMenuItem.Text = "Lagerbuchung"
 		'
 		'VerkaufToolStripMenuItem
 		'
@@ -213,6 +232,9 @@ Partial Class Main
 	Friend WithEvents LogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents VerbindungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents DatenbankdateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents LagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents LagerorteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents LagerbuchungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents VerkaufToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents VerkaufsstatistikToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents BestellungToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

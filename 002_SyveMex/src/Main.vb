@@ -82,6 +82,14 @@ Public Class Main
 #End Region
 
 #Region "Lager und Verkauf"
+	Private Sub LagerorteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LagerorteToolStripMenuItem.Click
+		Lagerort.Show()
+	End Sub
+
+	Private Sub LagerbuchungToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LagerbuchungToolStripMenuItem.Click
+		Lagerbuchung.Show()
+	End Sub
+
 	Private Sub VerkaufsstatistikToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VerkaufsstatistikToolStripMenuItem.Click
 		VorgangStat.Show()
 	End Sub

@@ -1,0 +1,163 @@
+Imports System.Reflection
+Imports SyveMex
+
+''' <summary>
+''' Stock: locations (Lagerort), stock movements entered in Lagerbuchung and posted by Buchen, the EUR/LEV calculator.
+''' </summary>
+Public Class StockTests
+
+    Public Sub New()
+        TestDb.Verbinden()
+    End Sub
+
+    ''' <summary>Types the text into the article control and presses Return, as a barcode scanner does.</summary>
+    Private Shared Sub ArtikelEintippen(ByVal control As ArtikelControl, ByVal text As String)
+        control.ObjektComboBox.Text = text
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control.ObjektComboBox, {New KeyEventArgs(Keys.Return)})
+    End Sub
+
+    Private Shared Function AktuellePosition(ByVal form As Lagerbuchung) As dsLager.lagerlagerbuchungRow
+        Return CType(CType(form.LagerlagerbuchungBindingSource.Current, DataRowView).Row, dsLager.lagerlagerbuchungRow)
+    End Function
+
+    Private Shared Sub ArtikelAnlegen(ByVal artNr As Integer, ByVal ean As String, ByVal ekPreis As Double)
+        TestDb.Execute("delete from grartikel where ArtNr = @p0", artNr)
+        TestDb.Execute("insert into grartikel (ArtNr, EAN, Bezeichnung, EKPreis) values (@p0, @p1, @p2, @p3)", artNr, ean, "Stocktest " & artNr, ekPreis)
+    End Sub
+
+    <Fact>
+    Public Sub Lagerort_NewLocationSavedByTheNavigator_IsInTheTable()
+        TestDb.Execute("delete from `grartikel-lagerort` where LagerNr = 9711")
+
+        Using form As New Lagerort()
+            form.Show()
+            form.ParentBindingNavigator.AddNewItem.PerformClick()
+            Dim row = CType(CType(form.GrartikellagerortBindingSource.Current, DataRowView).Row, dsLager._grartikel_lagerortRow)
+            row.LagerNr = 9711
+            row.LagerOrt = "Stocktest Regal"
+            form.BindingNavigatorSaveItem.PerformClick()
+        End Using
+
+        Assert.Equal("Stocktest Regal", TestDb.Scalar("select LagerOrt from `grartikel-lagerort` where LagerNr = 9711"))
+    End Sub
+
+    <Fact>
+    Public Sub Lagerbuchung_LagerkostenPosition_ZeroesQuantityAndWeights_TakesPurchasePrice()
+        ArtikelAnlegen(97121, "ST-97121", 4.25)
+
+        Using form As New Lagerbuchung()
+            form.Show()
+            form.LagerkostenRadioButton.Checked = True
+            form.ButtonPositionEinfuegen.PerformClick()
+            Dim row = AktuellePosition(form)
+            row.GewichtBrutto = 5
+            row.GewichtNetto = 4
+            row.GewichtTara = 1
+            row.Einheiten = 2
+
+            ArtikelEintippen(form.ArtikelControl1, "ST-97121")
+
+            Assert.Equal(97121, row.ArtNr)
+            Assert.Equal("LK", row.Vorgangstyp)
+            Assert.Equal(0.0, row.Stk)
+            Assert.Equal(0.0, row.GewichtBrutto)
+            Assert.Equal(0.0, row.GewichtNetto)
+            Assert.Equal(0.0, row.GewichtTara)
+            Assert.Equal(0.0, row.Einheiten)
+            Assert.Equal(4.25, row.EKPreis)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Lagerbuchung_NettoEntered_TaraIsBruttoMinusNetto()
+        Using form As New Lagerbuchung()
+            form.Show()
+            form.ButtonPositionEinfuegen.PerformClick()
+            Dim row = AktuellePosition(form)
+            row.GewichtBrutto = 12.5
+
+            form.GewichtNetto_TextBox.Text = "10"
+
+            Assert.Equal(10.0, row.GewichtNetto)
+            Assert.Equal(2.5, row.GewichtTara)
+            Assert.Equal(2.5.ToString(), form.GewichtTarra_TextBox.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Lagerbuchung_ScannedSerialNumber_ChoosesItsArticle_UnknownTextChangesNothing()
+        ArtikelAnlegen(97141, "ST-97141", 1)
+        Dim seriennr = "ST-SN-" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        TestDb.Execute("insert into `grartikel-itemtrackinghistory` (ArtNr, SerienNrOriginal, Vorgangstyp) values (97141, @p0, 'LE')", seriennr)
+
+        Using form As New Lagerbuchung()
+            form.Show()
+            form.ButtonPositionEinfuegen.PerformClick()
+            Dim row = AktuellePosition(form)
+
+            ArtikelEintippen(form.ArtikelControl1, "ST-UNBEKANNT-" & seriennr)
+            Assert.True(row.IsArtNrNull())
+
+            ArtikelEintippen(form.ArtikelControl1, seriennr)
+            Assert.Equal(97141, row.ArtNr)
+            Assert.Equal(97141, form.ArtikelControl1.ArtNr)
+            Assert.Equal(seriennr, row.Seriennr)
+            Assert.Equal(seriennr, form.SerienNrOriginal_TextBox.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Buchen_EingangAndAusgang_ChangeTheStock_LeaveMovementsAndTracking()
+        Dim seriennr = "ST-SN-" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        TestDb.Execute("delete from `grartikel-lagerbestand` where ArtNr = 97131")
+        TestDb.Execute("delete from `grartikel-lagerbewegung` where ArtNr = 97131")
+        TestDb.Execute("insert into lagerlagerbuchung (Vorgangstyp, Vorgangsnummer, Datum, ArtNr, Stk, EKPreis, LagerOrt, Seriennr) values ('LE', 20240506, '2024-05-06', 97131, 5, 2.5, 9713, @p0)", seriennr)
+        TestDb.Execute("insert into lagerlagerbuchung (Vorgangstyp, Vorgangsnummer, Datum, ArtNr, Stk, EKPreis, LagerOrt) values ('LA', 20240507, '2024-05-07', 97131, 2, 2.5, 9713)")
+
+        Buchen(False)
+
+        Assert.Equal(3, CInt(TestDb.Scalar("select LagerBestand from `grartikel-lagerbestand` where ArtNr = 97131 and LagerOrt = 9713")))
+        Assert.Equal(5, CInt(TestDb.Scalar("select Eingang from `grartikel-lagerbewegung` where ArtNr = 97131 and Vorgangstyp = 'LE'")))
+        Assert.Equal(2, CInt(TestDb.Scalar("select Ausgang from `grartikel-lagerbewegung` where ArtNr = 97131 and Vorgangstyp = 'LA'")))
+        Assert.Equal(0L, CLng(TestDb.Scalar("select count(*) from lagerlagerbuchung where ArtNr = 97131")))
+        Assert.Equal("97131", GetArtNrNachSeriennummer(seriennr))
+    End Sub
+
+    <Fact>
+    Public Sub Calculator_ConvertsBothWaysWithTheStoredRate()
+        TestDb.Execute("insert into ofvars (Name, Wert) values ('KURS_EUR_LEV', '1955') on duplicate key update Wert = '1955'")
+
+        Using form As New Form(), money As New TextBox With {.Text = "100"}, calculator As New Calculator()
+            calculator.TextBoxMoney = money
+            form.Controls.Add(money)
+            form.Controls.Add(calculator)
+            form.Show()
+
+            ' 100 / 1.955 = 51.15, shown as whole euros.
+            calculator.ButtonEur.PerformClick()
+            Assert.Equal("51", money.Text)
+
+            ' 51 * 1.955 = 99.705, rounded half to even.
+            calculator.ButtonLv.PerformClick()
+            Assert.Equal(99.7D, CDec(money.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Translate_English_TakesDictionaryTexts_UnknownTextsStay()
+        TestDb.Execute("delete from ofdictionary where DEU in ('Bewegungsart', 'Einbuchen')")
+        TestDb.Execute("insert into ofdictionary (DEU, ENG, BUL) values ('Bewegungsart', 'Movement', 'Движение')")
+
+        ModuleGlobals.Language = 2
+        Try
+            Using form As New Lagerbuchung()
+                form.Show()
+                Assert.Equal("Movement", form.GroupBoxBewegungsart.Text)
+                Assert.Equal("Einbuchen", form.EinbuchenButton.Text)
+            End Using
+        Finally
+            ModuleGlobals.Language = 1
+        End Try
+    End Sub
+
+End Class
