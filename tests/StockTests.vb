@@ -44,12 +44,16 @@ Public Class StockTests
     <Fact>
     Public Sub Lagerbuchung_LagerkostenPosition_ZeroesQuantityAndWeights_TakesPurchasePrice()
         ArtikelAnlegen(97121, "ST-97121", 4.25)
+        ' A position saved before, which the new one must leave alone.
+        TestDb.Execute("delete from lagerlagerbuchung where ArtNr = 97122")
+        TestDb.Execute("insert into lagerlagerbuchung (Vorgangstyp, ArtNr, Stk, GewichtBrutto) values ('LE', 97122, 3, 7)")
 
         Using form As New Lagerbuchung()
             form.Show()
             form.LagerkostenRadioButton.Checked = True
             form.ButtonPositionEinfuegen.PerformClick()
             Dim row = AktuellePosition(form)
+            Assert.Equal(DataRowState.Detached, row.RowState)
             row.GewichtBrutto = 5
             row.GewichtNetto = 4
             row.GewichtTara = 1
@@ -65,7 +69,12 @@ Public Class StockTests
             Assert.Equal(0.0, row.GewichtTara)
             Assert.Equal(0.0, row.Einheiten)
             Assert.Equal(4.25, row.EKPreis)
+
+            Dim gespeichert = form.DsLager.lagerlagerbuchung.Single(Function(r) Not r.IsArtNrNull() AndAlso r.ArtNr = 97122)
+            Assert.Equal(3.0, gespeichert.Stk)
+            Assert.Equal(7.0, gespeichert.GewichtBrutto)
         End Using
+        TestDb.Execute("delete from lagerlagerbuchung where ArtNr = 97122")
     End Sub
 
     <Fact>

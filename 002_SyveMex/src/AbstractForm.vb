@@ -18,6 +18,12 @@ Public Class AbstractForm
     Private WithEvents quelle As BindingSource
     Private zeileNeu As Boolean
 
+    ''' <summary>The table behind that source.</summary>
+    Private WithEvents tabelle As DataTable
+
+    ''' <summary>The bindings of the child's controls to that source.</summary>
+    Private ReadOnly bindungen As New List(Of Binding)
+
     Public Sub New()
         ' True adds the standard move, position, add and delete items.
         ParentBindingNavigator = New BindingNavigator(True)
@@ -33,41 +39,42 @@ Public Class AbstractForm
     End Sub
 
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-        ' Under Mono a grid that offers a new row makes it current when the child's Fill brings the
-        ' first rows into its empty list: the grid adds an empty row and shows none of the filled ones.
-        ' So the grids offer no new row while the child loads.
-        Dim grids As List(Of DataGridView) = Controls.OfType(Of DataGridView)().Where(Function(g) g.AllowUserToAddRows).ToList()
-        For Each grid As DataGridView In grids
+        ' Mono's grid mishandles its empty new row: it makes that row current when a Fill brings the first
+        ' rows into an empty list (adding an empty row and showing none of the filled ones) and fails when
+        ' a row is added to an empty list. So the grids offer no new row; the navigator's add button and the
+        ' child's own buttons add rows.
+        For Each grid As DataGridView In Controls.OfType(Of DataGridView)()
             grid.AllowUserToAddRows = False
         Next
         MyBase.OnLoad(e)
-        For Each grid As DataGridView In grids
-            grid.AllowUserToAddRows = True
-        Next
         quelle = ParentBindingNavigator.BindingSource
-        'LeerFuerNull(Controls)
+        tabelle = CType(quelle.List, DataView).Table
+        BindungenEinrichten(Controls)
     End Sub
 
     ''' <summary>
-    ''' Controls bound to the navigator's source show "" or 0 for an empty field. Mono cannot show an empty
-    ''' field in a number property (it throws) and leaves the previous row's text in a text box, which
-    ''' leaving the box would then write into the new row.
+    ''' Collects the bindings to the navigator's source; their controls show "" or 0 for an empty field. Mono
+    ''' cannot show an empty field in a number property (it throws) and leaves the previous row's text in a
+    ''' text box, which leaving the box would then write into the new row.
     ''' </summary>
-    Private Sub LeerFuerNull(ByVal controls As Control.ControlCollection)
+    Private Sub BindungenEinrichten(ByVal controls As Control.ControlCollection)
         For Each c As Control In controls
             For Each b As Binding In c.DataBindings
                 If b.DataSource Is quelle Then
                     Dim typ As Type = c.GetType().GetProperty(b.PropertyName).PropertyType
                     b.NullValue = If(typ.IsValueType, Activator.CreateInstance(typ), CObj(""))
+                    bindungen.Add(b)
                 End If
             Next
-            LeerFuerNull(c.Controls)
+            BindungenEinrichten(c.Controls)
         Next
     End Sub
 
     ''' <summary>
-    ''' A row added by AddNew becomes the current one, as on .NET; Mono's BindingSource stays on the row
-    ''' that was current, and the child would fill in that one.
+    ''' As on .NET, a row added by AddNew becomes the current one, and the controls show what code writes into
+    ''' the current row. Mono's BindingSource stays on the row that was current (the child would fill in that
+    ''' one), and Mono shows such writes only now and then, never for a new row: a box left unchanged would
+    ''' write its old text back.
     ''' </summary>
     Private Sub quelle_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles quelle.AddingNew
         zeileNeu = True
@@ -77,7 +84,16 @@ Public Class AbstractForm
         If zeileNeu AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
             zeileNeu = False
             quelle.Position = e.NewIndex
-            quelle.ResetCurrentItem()
+        End If
+    End Sub
+
+    Private Sub tabelle_ColumnChanged(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs) Handles tabelle.ColumnChanged
+        Dim aktuell As DataRowView = TryCast(quelle.Current, DataRowView)
+        If aktuell IsNot Nothing AndAlso e.Row Is aktuell.Row Then
+            ' The control being edited keeps the text typed so far.
+            For Each b As Binding In bindungen
+                If Not b.Control.ContainsFocus Then b.ReadValue()
+            Next
         End If
     End Sub
 

@@ -23,8 +23,8 @@ Public Class ArtikelControl
         Set(value As Integer)
             _ArtNr = value
             ObjektComboBox.SelectedValue = value
-            ' A value the list lacks, such as 0, shows no article. Mono keeps the old selection for it, and its
-            ' list jumps back to the first entry on the first -1; the second -1 stays.
+            ' A value the list lacks, such as 0, shows no article. Mono's list jumps to its first entry on the
+            ' first -1; the second -1 stays.
             If Not value.Equals(ObjektComboBox.SelectedValue) Then
                 ObjektComboBox.SelectedIndex = -1
                 ObjektComboBox.SelectedIndex = -1

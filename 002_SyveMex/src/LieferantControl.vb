@@ -7,6 +7,9 @@ Public Class LieferantControl
     Public Event IDNRChanged(ByVal IDNR As Integer)
 
     Private _IDNR As Integer
+    ' True while IDNR selects its entry, whose SelectedIndexChanged is then no choice of the user.
+    Private setzen As Boolean
+    ''' <summary>Set from code or through the binding; IDNRChanged reports only the user's choice.</summary>
     <System.ComponentModel.Bindable(True)>
     Public Property IDNR As Integer
         Get
@@ -14,8 +17,15 @@ Public Class LieferantControl
         End Get
         Set(value As Integer)
             _IDNR = value
-            ' Changing the selection raises SelectedIndexChanged, which reports IDNRChanged.
-            ObjektComboBox.SelectedValue = IDNR
+            setzen = True
+            ObjektComboBox.SelectedValue = value
+            ' A value the list lacks, such as 0, shows no supplier. Mono's list jumps to its first entry on
+            ' the first -1; the second -1 stays.
+            If Not value.Equals(ObjektComboBox.SelectedValue) Then
+                ObjektComboBox.SelectedIndex = -1
+                ObjektComboBox.SelectedIndex = -1
+            End If
+            setzen = False
         End Set
     End Property
 
@@ -23,7 +33,7 @@ Public Class LieferantControl
         Try
             FillComboBox(ObjektComboBox, SQL, "Lieferant", "IDNR")
             ' Shows the supplier already set; none for 0.
-            If _IDNR = 0 Then ObjektComboBox.Text = "" Else IDNR = _IDNR
+            IDNR = _IDNR
         Catch ex As Exception
             HandleAppError(ex, Nothing)
         End Try
@@ -31,7 +41,7 @@ Public Class LieferantControl
 
     Private Sub ObjektComboBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ObjektComboBox.SelectedIndexChanged
         Try
-            If VarType(ObjektComboBox.SelectedValue) = VariantType.Integer Then
+            If Not setzen AndAlso VarType(ObjektComboBox.SelectedValue) = VariantType.Integer Then
                 IDNR = CInt(ObjektComboBox.SelectedValue)
                 RaiseEvent IDNRChanged(IDNR)
             End If
