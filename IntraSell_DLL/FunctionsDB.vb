@@ -60,7 +60,7 @@ Public Module FunctionsDB
     End Function
 
     ''' <summary>Gives a command without connection the shared one and opens a closed connection.</summary>
-    Friend Sub ConnectCommand(ByVal cmd As MySqlCommand)
+    Public Sub ConnectCommand(ByVal cmd As MySqlCommand)
         If cmd.Connection Is Nothing Then cmd.Connection = CurrentDB
         If cmd.Connection.State <> ConnectionState.Open Then cmd.Connection.Open()
     End Sub

@@ -123,8 +123,7 @@ Public Module ModuleLager
 
     ''' <summary>Runs an insert, update or delete on the shared connection.</summary>
     Friend Sub Ausfuehren(ByVal cmd As MySqlCommand)
-        cmd.Connection = CurrentDB
-        If CurrentDB.State <> ConnectionState.Open Then CurrentDB.Open()
+        ConnectCommand(cmd)
         cmd.ExecuteNonQuery()
     End Sub
 
