@@ -78,6 +78,22 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub Lagerbuchung_OpenedWithSavedPosition_GridShowsItAndTheNewOne()
+        TestDb.Execute("delete from lagerlagerbuchung")
+        TestDb.Execute("insert into lagerlagerbuchung (Vorgangstyp, ArtNr, Stk) values ('LE', 97123, 3)")
+
+        Using form As New Lagerbuchung()
+            form.Show()
+            Dim grid = form.DataGridViewLagerLagerbuchung
+            Assert.Equal(97123, CInt(Assert.Single(grid.Rows.Cast(Of DataGridViewRow)).Cells("ArtNrDataGridViewTextBoxColumn").Value))
+
+            form.ButtonPositionEinfuegen.PerformClick()
+            Assert.Equal(2, grid.Rows.Count)
+        End Using
+        TestDb.Execute("delete from lagerlagerbuchung where ArtNr = 97123")
+    End Sub
+
+    <Fact>
     Public Sub Lagerbuchung_NettoEntered_TaraIsBruttoMinusNetto()
         Using form As New Lagerbuchung()
             form.Show()

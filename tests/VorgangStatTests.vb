@@ -26,8 +26,10 @@ Public Class VorgangStatTests
                 Dim verkauf As DataRow() = form.DsVorgaenge.buchVorgangArtikelVerkauf.Select("EAN in ('S97201', 'S97202')")
                 Assert.Equal("S97201", Assert.Single(verkauf)("EAN"))
 
-                Dim zeilen As Func(Of Integer) = Function() CType(form.BuchVorgangArtikelVerkaufBindingSource.List, DataView).Cast(Of DataRowView).Count(Function(r) Not r.IsNew)
-                Dim alle As Integer = zeilen()
+                ' What the grid shows: every loaded row, and no empty new row.
+                Dim zeilen As Func(Of Integer) = Function() form.BuchVorgangArtikelVerkaufDataGridView.Rows.Count
+                Dim alle As Integer = form.DsVorgaenge.buchVorgangArtikelVerkauf.Count
+                Assert.Equal(alle, zeilen())
                 form.FilterTextBox.Text = "EAN = 'S97201'"
                 form.FilterButton.PerformClick()
                 Assert.Equal(1, zeilen())

@@ -21,8 +21,8 @@ Public Class AbstractForm
     ''' <summary>The table behind that source.</summary>
     Private WithEvents tabelle As DataTable
 
-    ''' <summary>The bindings of the child's controls to that source.</summary>
-    Private ReadOnly bindungen As New List(Of Binding)
+    ''' <summary>The bindings of the child's controls; those to that source show what code writes into its row.</summary>
+    Private bindungen As List(Of Binding)
 
     Public Sub New()
         ' True adds the standard move, position, add and delete items.
@@ -39,35 +39,11 @@ Public Class AbstractForm
     End Sub
 
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
-        ' Mono's grid mishandles its empty new row: it makes that row current when a Fill brings the first
-        ' rows into an empty list (adding an empty row and showing none of the filled ones) and fails when
-        ' a row is added to an empty list. So the grids offer no new row; the navigator's add button and the
-        ' child's own buttons add rows.
-        For Each grid As DataGridView In Controls.OfType(Of DataGridView)()
-            grid.AllowUserToAddRows = False
-        Next
+        ' The grids offer no new row: the navigator's add button and the child's own buttons add rows.
+        bindungen = FuerMonoEinrichten(Controls)
         MyBase.OnLoad(e)
         quelle = ParentBindingNavigator.BindingSource
         tabelle = CType(quelle.List, DataView).Table
-        BindungenEinrichten(Controls)
-    End Sub
-
-    ''' <summary>
-    ''' Collects the bindings to the navigator's source; their controls show "" or 0 for an empty field. Mono
-    ''' cannot show an empty field in a number property (it throws) and leaves the previous row's text in a
-    ''' text box, which leaving the box would then write into the new row.
-    ''' </summary>
-    Private Sub BindungenEinrichten(ByVal controls As Control.ControlCollection)
-        For Each c As Control In controls
-            For Each b As Binding In c.DataBindings
-                If b.DataSource Is quelle Then
-                    Dim typ As Type = c.GetType().GetProperty(b.PropertyName).PropertyType
-                    b.NullValue = If(typ.IsValueType, Activator.CreateInstance(typ), CObj(""))
-                    bindungen.Add(b)
-                End If
-            Next
-            BindungenEinrichten(c.Controls)
-        Next
     End Sub
 
     ''' <summary>
@@ -92,7 +68,7 @@ Public Class AbstractForm
         If aktuell IsNot Nothing AndAlso e.Row Is aktuell.Row Then
             ' The control being edited keeps the text typed so far.
             For Each b As Binding In bindungen
-                If Not b.Control.ContainsFocus Then b.ReadValue()
+                If b.DataSource Is quelle AndAlso Not b.Control.ContainsFocus Then b.ReadValue()
             Next
         End If
     End Sub

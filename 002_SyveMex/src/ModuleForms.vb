@@ -18,6 +18,28 @@ Public Module ModuleForms
     End Sub
 
     ''' <summary>
+    ''' Readies the grids and bound controls of a form, containers included, for Mono before its Load fills them.
+    ''' Mono's grid makes its empty new row current when a Fill brings the first rows into an empty list, adding an
+    ''' empty row and showing none of the filled ones, and fails when a row is added to an empty list: so the grids
+    ''' offer no new row. Mono throws where a number property is bound to an empty field, which also keeps the grid
+    ''' from hearing of the filled rows, and leaves the previous row's text in a text box: so the bound controls show
+    ''' 0 or "" for an empty field. Returns the bindings.
+    ''' </summary>
+    Public Function FuerMonoEinrichten(ByVal controls As Control.ControlCollection) As List(Of Binding)
+        Dim bindungen As New List(Of Binding)
+        For Each c As Control In controls
+            If TypeOf c Is DataGridView Then CType(c, DataGridView).AllowUserToAddRows = False
+            For Each b As Binding In c.DataBindings
+                Dim typ As Type = c.GetType().GetProperty(b.PropertyName).PropertyType
+                b.NullValue = If(typ.IsValueType, Activator.CreateInstance(typ), CObj(""))
+                bindungen.Add(b)
+            Next
+            bindungen.AddRange(FuerMonoEinrichten(c.Controls))
+        Next
+        Return bindungen
+    End Function
+
+    ''' <summary>
     ''' Puts the texts of the form and of its labels, buttons and group boxes into the user's language
     ''' by ofdictionary, whose DEU column holds the German text: Language 2 takes ENG, 3 BUL. German (1)
     ''' and texts the dictionary lacks stay as they are.

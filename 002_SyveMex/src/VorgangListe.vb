@@ -20,6 +20,11 @@ Public Class VorgangListe
         DatumVon.Value = New Date(Today.Year, 1, 1)
     End Sub
 
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        FuerMonoEinrichten(Controls)
+        MyBase.OnLoad(e)
+    End Sub
+
     Private Sub VorgangListe_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             Dim cmd As New MySqlCommand("select Typ, Nummer, Datum, KundNr, SummeBrutto, Status, Abgeschlossen from buchvorgang where Datum >= @DatumVon order by Datum, Typ, Nummer")
