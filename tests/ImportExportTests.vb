@@ -191,8 +191,7 @@ Public Class ImportExportTests
         Try
             Directory.SetCurrentDirectory(Path.GetTempPath())
             Dim gefunden As String = IntraSell_AccessAutomation.GetDatabaseName(name)
-            Assert.NotEqual(name, gefunden)
-            Assert.True(File.Exists(gefunden), gefunden)
+            Assert.Equal(datei, gefunden)
         Finally
             Directory.SetCurrentDirectory(ordner)
             File.Delete(datei)

@@ -58,6 +58,22 @@ Public Class PosRegisterTests
     End Sub
 
     <Fact>
+    Public Sub PrintLogo_SendsTheRasterOfVorlagenLogoToThePrinter()
+        Dim port As String = Path.GetTempFileName()
+        Try
+            IntraSell_DLL.Printing.ClassPrinter.PrinterPort = port
+            SyveMex.ModulePOSPrinter.PrintLogo()
+
+            ' GS v 0, mode 0, 12 bytes a row, 48 rows: the 96 x 48 pixels of vorlagen/logo.png.
+            Dim daten As Byte() = File.ReadAllBytes(port)
+            Assert.Equal(New Byte() {29, 118, 48, 0, 12, 0, 48, 0}, daten.Take(8).ToArray())
+            Assert.Equal(8 + 12 * 48, daten.Length)
+        Finally
+            File.Delete(port)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SqlToText_ReadsTheRowsOfTheQuery_UpToMaxPrintRows()
         Assert.Equal("a" & Environment.NewLine & "b" & Environment.NewLine, SyveMex.ModulePOSPrinter.SqlToText("select 'a' union all select 'b' union all select 'c'", 2))
     End Sub

@@ -93,7 +93,7 @@ Module ModulePOSPrinter
 
     End Sub
     Sub PrintLogo()
-        Dim LogoName As String = "vorlagen\logo.png"
+        Dim LogoName As String = System.IO.Path.Combine("vorlagen", "logo.png")
         If System.IO.File.Exists(LogoName) Then
             Dim logoImage As System.Drawing.Image = System.Drawing.Image.FromFile(LogoName)
             Dim posPrinter As New ClassPrinter(Nothing, ClassPrinter.ePOSPrinterType.POSPRINTER_NOVADRUCK, logoImage)

@@ -14,17 +14,17 @@ Public Module DatabaseFilename
 
         Dim folder As String = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
 
-        ' GetDirectoryName turns the CodeBase URI's slashes into backslashes, leaving a "file:\"
-        ' prefix to strip.
+        ' GetDirectoryName turns the CodeBase URI's slashes into the platform's separator, leaving a
+        ' "file:\" prefix to strip on Windows and "file:" under Mono.
         folder = folder.Replace("file:\", "").Replace("file:", "")
 
         Dim filename As String = folder + relativeOrAbsolutePath
 
-        ' A separator is added only when neither side has one, e.g. "C:\app" + "data.mdb" gives
-        ' "C:\app\data.mdb".
-        If (Right(folder, 1) <> "\" And Left(relativeOrAbsolutePath, 1) <> "\") Then
+        ' The platform's separator is added only when neither side has one, e.g. "C:\app" + "data.mdb"
+        ' gives "C:\app\data.mdb".
+        If (Right(folder, 1) <> Path.DirectorySeparatorChar And Left(relativeOrAbsolutePath, 1) <> Path.DirectorySeparatorChar) Then
 
-            filename = (folder + ("\" + relativeOrAbsolutePath))
+            filename = (folder + (Path.DirectorySeparatorChar + relativeOrAbsolutePath))
 
         End If
 
