@@ -146,11 +146,12 @@ Public Class PopUpTests
     End Sub
 
     <Fact>
-    Public Sub MainTimer_OnPcWithSignatureUnit_RunsQueuedCommand_MainLogsItWithItsDocument()
+    Public Sub MainTimer_OnPcWithSignatureUnit_RunsQueuedCommand_MainLogsItWithItsDocumentWithoutNotiz()
         Dim nummer As Integer = New Random().Next(100000000, 2000000000)
         Dim ini As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "IntraSell.ini")
         Dim iniBefore As String = If(File.Exists(ini), File.ReadAllText(ini), Nothing)
-        TestDb.Execute("INSERT INTO buchvorgang (Nummer, Typ, KundNr, Notiz) VALUES (@p0, 'AU', 0, 'Online')", nummer)
+        ' A document without Notiz, as most are.
+        TestDb.Execute("INSERT INTO buchvorgang (Nummer, Typ, KundNr) VALUES (@p0, 'AU', 0)", nummer)
         Try
             File.WriteAllText(ini, "SIGNATUREINHEIT=1" & Environment.NewLine)
             Using logForm As New SyveMex.Log, main As New SyveMex.Main
@@ -159,7 +160,7 @@ Public Class PopUpTests
                 AddHandler SyveMex_Base.ModuleGlobal.CommandRequestEvent, AddressOf main.CommandRequested
                 Try
                     SyveMex_Base.ModuleGlobal.RequestCommand(New IntraSellVorgangCommand With {.command = IntraSellCommands.Print, .Typ = "AU", .Nummer = nummer})
-                    main.TimerTasks.GetType().GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.TimerTasks, {EventArgs.Empty})
+                    TestDb.MitMeldungenSchliessen(Sub() main.TimerTasks.GetType().GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.TimerTasks, {EventArgs.Empty}))
                 Finally
                     RemoveHandler SyveMex_Base.ModuleGlobal.CommandRequestEvent, AddressOf main.CommandRequested
                 End Try

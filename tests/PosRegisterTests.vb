@@ -9,19 +9,6 @@ Public Class PosRegisterTests
         TestDb.Verbinden()
     End Sub
 
-    ''' <summary>Runs the action while a timer closes every message box it opens.</summary>
-    Private Shared Sub MitMeldungenSchliessen(ByVal action As Action)
-        Using timer As New Timer With {.Interval = 200}
-            AddHandler timer.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                           If f.GetType().Name = "MessageBoxForm" Then f.Close()
-                                       Next
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
-    End Sub
-
     <Fact>
     Public Sub RegKassaUeberleitung_FillsThePrintFileFromTheDocument()
         TestDb.Execute("delete from buchvorgang where Typ = 'AR' and Nummer = 97101")
@@ -46,10 +33,12 @@ Public Class PosRegisterTests
     Public Sub Monatsbeleg_OfTheRegister_BecomesAClosedARDocument()
         Using main As New Form
             main.Show()
+            ' Opened twice, the administration still makes one document of the receipt.
             SyveMex.ModulePOSPrinter.KassaVerwaltung(main)
-            Dim verwaltung As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Text = "Kassaverwaltung")
-            MitMeldungenSchliessen(Sub() CType(verwaltung.Controls(0), Button).PerformClick())
-            verwaltung.Close()
+            SyveMex.ModulePOSPrinter.KassaVerwaltung(main)
+            Dim verwaltung As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Text = "Kassaverwaltung").ToList()
+            TestDb.MitMeldungenSchliessen(Sub() CType(verwaltung.Last().Controls(0), Button).PerformClick())
+            verwaltung.ForEach(Sub(f) f.Close())
         End Using
 
         Dim nummer As Long = CLng(File.ReadAllLines("Registrierkassa.journal").Last().Split("_"c)(1))

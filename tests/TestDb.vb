@@ -37,6 +37,19 @@ Public Module TestDb
         Global.SyveMex.My.MySettings.Default("intrasell_daten_2_ConnectionString") = ConnectionString
     End Sub
 
+    ''' <summary>Runs the action while a timer closes every message box it opens.</summary>
+    Public Sub MitMeldungenSchliessen(ByVal action As Action)
+        Using timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                           If f.GetType().Name = "MessageBoxForm" Then f.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+    End Sub
+
     ''' <summary>Parameters are named @p0, @p1, ... in the order given.</summary>
     Private Function MakeCommand(ByVal conn As MySqlConnection, ByVal sql As String, ByVal args() As Object) As MySqlCommand
         Dim cmd As New MySqlCommand(sql, conn)

@@ -50,6 +50,8 @@ Public Class Main
 			da.Fill(vorgaenge)
 		End Using
 		Dim row = vorgaenge.FindByNummerTyp(vorgangCmd.Nummer, vorgangCmd.Typ)
+		' VorgangInBearbeitung reads Notiz unchecked: a document without one (most, and every month receipt) gets "".
+		If row IsNot Nothing AndAlso row.IsNotizNull Then row.Notiz = ""
 		Dim vorgang As String = If(row Is Nothing, vorgangCmd.Typ & "-" & vorgangCmd.Nummer & " (nicht gefunden)", New VorgangInBearbeitung(row).ToString())
 		WriteLog("Command " & vorgangCmd.command.ToString() & " für Vorgang " & vorgang)
 	End Sub

@@ -103,8 +103,9 @@ Module ModulePOSPrinter
     End Sub
 
     Public Sub KassaVerwaltung(parent As Windows.Forms.Form)
-        ' Each call adds another handler to the shared event, so after n calls BelegErstellt runs
-        ' n times per receipt.
+        ' The shared event gets its handler once, however often the administration is opened, so
+        ' BelegErstellt runs once per receipt.
+        RemoveHandler Registrierkassa.Registrierkassa.BelegErstellt, AddressOf BelegErstellt
         AddHandler Registrierkassa.Registrierkassa.BelegErstellt, AddressOf BelegErstellt
         regKassa.KassaVerwaltung(parent)
     End Sub
