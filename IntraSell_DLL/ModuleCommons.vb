@@ -14,15 +14,14 @@ Public Module ModuleCommons
     End Function
 
     ''' <summary>
-    ''' Stores the file (its name as given and its bytes) as a document of the record that
-    ''' TabelleName and FilterString name.
+    ''' Stores the file's name as given as a document of the record that TabelleName and
+    ''' FilterString name; the document opens from that name.
     ''' </summary>
     Public Sub DokumentSpeichern(ByVal TabelleName As String, ByVal FilterString As String, ByVal FileName As String)
-        Dim cmd As New MySqlCommand("insert into ofDokumente (TabelleName, FilterString, DokumenteName, Dokument) values (@TabelleName, @FilterString, @DokumenteName, @Dokument)")
+        Dim cmd As New MySqlCommand("insert into ofDokumente (TabelleName, FilterString, DokumenteName) values (@TabelleName, @FilterString, @DokumenteName)")
         cmd.Parameters.AddWithValue("TabelleName", TabelleName)
         cmd.Parameters.AddWithValue("FilterString", FilterString)
         cmd.Parameters.AddWithValue("DokumenteName", FileName)
-        cmd.Parameters.AddWithValue("Dokument", IO.File.ReadAllBytes(FileName))
         ConnectCommand(cmd)
         cmd.ExecuteNonQuery()
     End Sub

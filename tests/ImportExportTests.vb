@@ -143,18 +143,23 @@ Public Class ImportExportTests
     End Sub
 
     <Fact>
-    Public Sub UpdateAppSettings_RewritesOnlyTheNamedConnectionString()
+    Public Sub VerbindungAendern_ReachesTheNextStartsSettings_OtherConnectionStaysAndTheRunningOneSwitches()
         Dim datei As String = AppDomain.CurrentDomain.SetupInformation.ConfigurationFile
         Dim original As Byte() = File.ReadAllBytes(datei)
+        Dim neu As String = TestDb.ConnectionString & ";connectiontimeout=7"
         Try
-            AppConfigFileSettings.UpdateAppSettings("SyveMex.My.MySettings.intrasell_daten_2ConnectionString", "server=neu")
+            SyveMex.Main.VerbindungAendern(neu)
 
-            Dim doc As New Xml.XmlDocument
-            doc.Load(datei)
-            Assert.Equal("server=neu", doc.SelectSingleNode("//connectionStrings/add[@name='SyveMex.My.MySettings.intrasell_daten_2ConnectionString']/@connectionString").Value)
-            Assert.Equal(TestDb.ConnectionString, doc.SelectSingleNode("//connectionStrings/add[@name='SyveMex.My.MySettings.intrasell_daten_2_ConnectionString']/@connectionString").Value)
+            ' Read as the settings of the next start read it: Mono from applicationSettings, .NET from connectionStrings.
+            Dim config = Configuration.ConfigurationManager.OpenMappedExeConfiguration(New Configuration.ExeConfigurationFileMap With {.ExeConfigFilename = datei}, Configuration.ConfigurationUserLevel.None)
+            Dim einstellungen = CType(config.GetSection("applicationSettings/SyveMex.My.MySettings"), Configuration.ClientSettingsSection)
+            Assert.Equal(neu, einstellungen.Settings.Get("intrasell_daten_2_ConnectionString").Value.ValueXml.InnerText)
+            Assert.Equal(neu, config.ConnectionStrings.ConnectionStrings("SyveMex.My.MySettings.intrasell_daten_2_ConnectionString").ConnectionString)
+            Assert.Equal(TestDb.ConnectionString, config.ConnectionStrings.ConnectionStrings("SyveMex.My.MySettings.intrasell_daten_2ConnectionString").ConnectionString)
+            Assert.Equal(7, CurrentDB.ConnectionTimeout)
         Finally
             File.WriteAllBytes(datei, original)
+            TestDb.Verbinden()
         End Try
     End Sub
 

@@ -103,23 +103,4 @@ Public Class IntraSellDllTests
         Assert.Equal(5.0, intrasell.preise.GetPreis(-1, 987631, 1, "Zustellung", Nothing))
     End Sub
 
-    <Fact>
-    Public Sub Dokument_SavedWithNameAndBytes_ThenDeleted()
-        Dim file As String = Path.GetTempFileName()
-        Try
-            System.IO.File.WriteAllBytes(file, New Byte() {1, 2, 3})
-            TestDb.Execute("delete from ofDokumente where TabelleName = 'DllTest'")
-
-            DokumentSpeichern("DllTest", "IDNR=1", file)
-
-            Dim id As Integer = CInt(TestDb.Scalar("select Id from ofDokumente where TabelleName = 'DllTest' and FilterString = 'IDNR=1' and DokumenteName = @p0", file))
-            Assert.Equal(New Byte() {1, 2, 3}, CType(TestDb.Scalar("select Dokument from ofDokumente where Id = @p0", id), Byte()))
-
-            DokumentLoeschen(id)
-            Assert.Equal(0L, TestDb.Scalar("select count(*) from ofDokumente where Id = @p0", id))
-        Finally
-            System.IO.File.Delete(file)
-        End Try
-    End Sub
-
 End Class

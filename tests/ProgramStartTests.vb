@@ -14,7 +14,7 @@ Public Class ProgramStartTests
         SyveMex.ModuleSetup.SpracheFestlegen("ENG")
         Assert.Equal(2, SyveMex.ModuleGlobals.Language)
         Assert.Equal("en-US", CultureInfo.CurrentUICulture.Name)
-        SyveMex.ModuleSetup.SpracheFestlegen("SRP")
+        SyveMex.ModuleSetup.SpracheFestlegen("BUL")
         Assert.Equal(3, SyveMex.ModuleGlobals.Language)
         SyveMex.ModuleSetup.SpracheFestlegen("DEU")
         Assert.Equal(1, SyveMex.ModuleGlobals.Language)
@@ -39,6 +39,22 @@ Public Class ProgramStartTests
             Assert.Equal("kassa9701", SyveMex.ModuleGlobals.Username)
         Finally
             TestDb.Execute("delete from ofmitarbeiter where IDNR = 9701")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Start_LogsIntoTheFileThatLogFilenameNames()
+        Dim name As String = "Starttest" & Guid.NewGuid().ToString("N") & ".log"
+        Dim datei As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name)
+        SyveMex.My.MySettings.Default("LOG_FILENAME") = name
+        Try
+            Call New SyveMex.My.MyApplication().Me_Startup(Nothing, Nothing)
+            WriteLog("Zeile für die Logdatei")
+            Assert.Contains("Zeile für die Logdatei", IO.File.ReadAllText(datei))
+        Finally
+            SyveMex.My.MySettings.Default("LOG_FILENAME") = "IntraSell.log"
+            ModuleLog.LogFileName = "IntraSell.log"
+            IO.File.Delete(datei)
         End Try
     End Sub
 

@@ -7,7 +7,7 @@ Public Class AppConfigFileSettings
     Public Shared Sub UpdateAppSettings(ByVal KeyName As String, ByVal KeyValue As String)
         Dim doc As New XmlDocument
         doc.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
-        For Each elem As XmlNode In doc.DocumentElement
+        For Each elem As XmlElement In doc.DocumentElement
             If elem.Name = "connectionStrings" Then
                 For Each node As XmlNode In elem.ChildNodes
                     ' Matching is by attribute position: the first attribute is taken as the

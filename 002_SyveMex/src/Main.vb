@@ -65,13 +65,24 @@ Public Class Main
 	Private Sub VerbindungToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VerbindungToolStripMenuItem.Click
 		Try
 			Dim connString As String = InputBox("Verbindungszeichenfolge", "Verbindung ändern", My.Settings.intrasell_daten_2_ConnectionString)
-			If connString = "" Then Exit Sub
-			AppConfigFileSettings.UpdateAppSettings("SyveMex.My.MySettings.intrasell_daten_2_ConnectionString", connString)
-			ResetConnection(connString, True)
-			My.Settings("intrasell_daten_2_ConnectionString") = connString
+			If connString <> "" Then VerbindungAendern(connString)
 		Catch ex As Exception
 			HandleAppError(ex)
 		End Try
+	End Sub
+
+	''' <summary>
+	''' Writes the connection into the config file, where the next start reads it, and switches the running connection to it.
+	''' </summary>
+	Friend Shared Sub VerbindungAendern(ByVal connString As String)
+		AppConfigFileSettings.UpdateAppSettings("SyveMex.My.MySettings.intrasell_daten_2_ConnectionString", connString)
+		' Mono's settings read the connection from applicationSettings, where App.config holds it too.
+		Dim config As New Xml.XmlDocument
+		config.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
+		config.SelectSingleNode("//SyveMex.My.MySettings/setting[@name='intrasell_daten_2_ConnectionString']/value").InnerText = connString
+		config.Save(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
+		ResetConnection(connString, True)
+		My.Settings("intrasell_daten_2_ConnectionString") = connString
 	End Sub
 
 	Private Sub DatenbankdateiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DatenbankdateiToolStripMenuItem.Click

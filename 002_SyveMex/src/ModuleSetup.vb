@@ -8,8 +8,8 @@ Imports System.Threading
 Module ModuleSetup
 
     ''' <summary>
-    ''' Sets ModuleGlobals.Language (1 German, 2 English, 3 Serbian) and the UI culture from a language code
-    ''' such as My.Settings.language ("DEU"); an unknown code keeps German.
+    ''' Sets ModuleGlobals.Language (1 German, 2 English, 3 Bulgarian) and the UI culture from a language code
+    ''' as ofdictionary names its columns (DEU, ENG, BUL), such as My.Settings.language; an unknown code keeps German.
     ''' </summary>
     Public Sub SpracheFestlegen(ByVal language As String)
         Dim culture As String
@@ -17,9 +17,9 @@ Module ModuleSetup
             Case "ENG"
                 ModuleGlobals.Language = 2
                 culture = "en-US"
-            Case "SRP"
+            Case "BUL"
                 ModuleGlobals.Language = 3
-                culture = "sr-Latn-RS"
+                culture = "bg-BG"
             Case Else
                 ModuleGlobals.Language = 1
                 culture = "de-DE"

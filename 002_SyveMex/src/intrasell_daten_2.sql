@@ -694,7 +694,6 @@ CREATE TABLE ofDokumente (
   TabelleName VARCHAR(255),
   FilterString VARCHAR(255),
   DokumenteName VARCHAR(255),
-  Dokument LONGBLOB,
   PRIMARY KEY (Id)
 );
 

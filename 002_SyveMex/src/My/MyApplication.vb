@@ -8,6 +8,7 @@ Namespace My
             ModuleSetup.SpracheFestlegen(My.Settings.language)
 
             ModuleSetup.CopyVorlagen()
+            ModuleLog.LogFileName = My.Settings.LOG_FILENAME
         End Sub
 
     End Class
