@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Reflection
 Imports SyveMex
 
@@ -146,6 +147,35 @@ Public Class StockTests
         Assert.Equal(2, CInt(TestDb.Scalar("select Ausgang from `grartikel-lagerbewegung` where ArtNr = 97131 and Vorgangstyp = 'LA'")))
         Assert.Equal(0L, CLng(TestDb.Scalar("select count(*) from lagerlagerbuchung where ArtNr = 97131")))
         Assert.Equal("97131", GetArtNrNachSeriennummer(seriennr))
+    End Sub
+
+    <Fact>
+    Public Sub Buchen_SerialNumberArticleWithoutOne_GetsTrackedSerialNumbersOnBarcodeLabels_OtherArticleKeepsItsLabel()
+        ArtikelAnlegen(97151, "ST-97151", 1)
+        ArtikelAnlegen(97152, "ST-97152", 1)
+        TestDb.Execute("update grartikel set Seriennummer = 1 where ArtNr = 97151")
+        TestDb.Execute("delete from `grartikel-itemtrackinghistory` where ArtNr = 97151")
+        TestDb.Execute("delete from lagerlagerbuchung")
+        TestDb.Execute("insert into lagerlagerbuchung (Vorgangstyp, Vorgangsnummer, Datum, ArtNr, Stk, LagerOrt) values ('LE', 20240508, '2024-05-08', 97151, 2, 9715), ('LE', 20240508, '2024-05-08', 97152, 1, 9715)")
+        Dim port As String = Path.GetTempFileName()
+        Try
+            IntraSell_DLL.Printing.ClassPrinter.PrinterPort = port
+
+            Buchen(True)
+
+            Dim seriennummern As String() = CStr(TestDb.Scalar("select group_concat(SerienNrOriginal) from `grartikel-itemtrackinghistory` where ArtNr = 97151")).Split(","c)
+            Assert.Equal(2, seriennummern.Distinct().Count())
+            Dim gedruckt As String = Text.Encoding.ASCII.GetString(File.ReadAllBytes(port))
+            For Each seriennr As String In seriennummern
+                Assert.Equal("97151", GetArtNrNachSeriennummer(seriennr))
+                ' GS k 4: the serial number as a CODE39 barcode, up to NUL.
+                Assert.Contains(ChrW(29) & "k" & ChrW(4) & seriennr & ChrW(0) & vbCrLf & "Stocktest 97151", gedruckt)
+            Next
+            Assert.Equal(2, gedruckt.Split({ChrW(29) & "k"}, StringSplitOptions.None).Length - 1)
+            Assert.Contains(ChrW(29) & "!" & ChrW(17) & "ST-97152", gedruckt)
+        Finally
+            File.Delete(port)
+        End Try
     End Sub
 
     <Fact>

@@ -30,7 +30,9 @@ Public Module ModuleLager
     ''' Posts every saved position of lagerlagerbuchung: LE adds its Stk to the article's stock at its
     ''' location (`grartikel-lagerbestand`), LA takes it off, LK (storage costs) leaves the stock alone.
     ''' Each position leaves a `grartikel-lagerbewegung` row, one with a serial number also an item-tracking
-    ''' row, and is deleted. With druckeBarcode each position's label goes to the POS printer.
+    ''' row, and is deleted. A position without serial number whose article needs one (grArtikel.Seriennummer)
+    ''' gets one generated serial number a piece, each tracked. With druckeBarcode each position's label goes
+    ''' to the POS printer, a generated serial number's label as a barcode.
     ''' </summary>
     Public Sub Buchen(ByVal druckeBarcode As Boolean)
         Dim positionen As DataTable = OpenRecordsetInMemory(New MySqlCommand("select Id, Vorgangstyp, Vorgangsnummer, Datum, ArtNr, Stk, EKPreis, LagerOrt, Einheiten, GewichtBrutto, GewichtNetto, GewichtTara, Seriennr from lagerlagerbuchung order by Id"))
@@ -38,12 +40,23 @@ Public Module ModuleLager
         For Each position As DataRow In positionen.Rows
             Dim typ As String = position("Vorgangstyp").ToString()
             Dim seriennr As String = position("Seriennr").ToString()
+            Dim artikel As New MySqlCommand("select Seriennummer from grArtikel where ArtNr = @ArtNr")
+            artikel.Parameters.AddWithValue("ArtNr", position("ArtNr"))
 
             If typ = "LE" Then BestandAendern(position, 1)
             If typ = "LA" Then BestandAendern(position, -1)
             BewegungSchreiben(position, typ)
-            If seriennr <> "" Then TrackingSchreiben(position)
-            If druckeBarcode Then BarcodeDrucken(position, seriennr)
+            If seriennr <> "" Then TrackingSchreiben(position, seriennr)
+            If seriennr = "" AndAlso True.Equals(FirstRow(artikel)) Then
+                ' Article, position and piece make the serial number unique.
+                For stueck As Integer = 1 To CInt(position("Stk"))
+                    Dim generiert As String = position("ArtNr") & "-" & position("Id") & "-" & stueck
+                    TrackingSchreiben(position, generiert)
+                    If druckeBarcode Then BarcodeDrucken(position, generiert, True)
+                Next
+            ElseIf druckeBarcode Then
+                BarcodeDrucken(position, seriennr)
+            End If
 
             Dim cmd As New MySqlCommand("delete from lagerlagerbuchung where Id = @Id")
             cmd.Parameters.AddWithValue("Id", position("Id"))
@@ -95,11 +108,11 @@ Public Module ModuleLager
     End Sub
 
     ''' <summary>The serial number's booking, by which GetArtNrNachSeriennummer finds its article.</summary>
-    Private Sub TrackingSchreiben(ByVal position As DataRow)
+    Private Sub TrackingSchreiben(ByVal position As DataRow, ByVal seriennr As String)
         Dim cmd As New MySqlCommand("insert into `grartikel-itemtrackinghistory` (ArtNr, SerienNrOriginal, Timestamp, Vorgangstyp, Vorgangsnummer) values (@ArtNr, @Seriennr, @Datum, @Vorgangstyp, @Vorgangsnummer)")
         With cmd.Parameters
             .AddWithValue("ArtNr", position("ArtNr"))
-            .AddWithValue("Seriennr", position("Seriennr"))
+            .AddWithValue("Seriennr", seriennr)
             .AddWithValue("Datum", position("Datum"))
             .AddWithValue("Vorgangstyp", position("Vorgangstyp"))
             .AddWithValue("Vorgangsnummer", position("Vorgangsnummer"))
@@ -107,13 +120,16 @@ Public Module ModuleLager
         Ausfuehren(cmd)
     End Sub
 
-    ''' <summary>A label with the serial number (else the article's EAN) in large print and the article's name.</summary>
-    Private Sub BarcodeDrucken(ByVal position As DataRow, ByVal seriennr As String)
+    ''' <summary>
+    ''' A label with the serial number (else the article's EAN) in large print, a generated one as a barcode,
+    ''' and the article's name.
+    ''' </summary>
+    Private Sub BarcodeDrucken(ByVal position As DataRow, ByVal seriennr As String, Optional ByVal generiert As Boolean = False)
         Dim cmd As New MySqlCommand("select EAN from grArtikel where ArtNr = @ArtNr")
         cmd.Parameters.AddWithValue("ArtNr", position("ArtNr"))
         Dim code As String = If(seriennr <> "", seriennr, FirstRow(cmd) & "")
         cmd.CommandText = "select Bezeichnung from grArtikel where ArtNr = @ArtNr"
-        Dim label As String = "[CENTER][BIG]" & code & "[/BIG]" & vbCrLf & FirstRow(cmd) & vbCrLf & "[/CENTER][CUT]"
+        Dim label As String = "[CENTER]" & If(generiert, "[BARCODE]" & code & "[/BARCODE]", "[BIG]" & code & "[/BIG]") & vbCrLf & FirstRow(cmd) & vbCrLf & "[/CENTER][CUT]"
 
         Dim printer As New ClassPrinter(Nothing, ClassPrinter.ePOSPrinterType.POSPRINTER_NOVADRUCK)
         printer.CodeToPos(label)

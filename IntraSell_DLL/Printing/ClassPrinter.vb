@@ -24,12 +24,16 @@ Namespace Printing
         Private Const ESC As Char = ChrW(27)
         Private Const GS As Char = ChrW(29)
 
-        ''' <summary>The printer codes of a print file and the ESC/POS sequences they stand for.</summary>
+        ''' <summary>
+        ''' The printer codes of a print file and the ESC/POS sequences they stand for; [BARCODE] prints the text up to
+        ''' [/BARCODE] as a CODE39 barcode (digits, capitals, space and -.$/+%).
+        ''' </summary>
         Private Shared ReadOnly codes(,) As String = {
             {"[B]", ESC & "E" & ChrW(1)}, {"[/B]", ESC & "E" & ChrW(0)},
             {"[BIG]", GS & "!" & ChrW(17)}, {"[/BIG]", GS & "!" & ChrW(0)},
             {"[CENTER]", ESC & "a" & ChrW(1)}, {"[/CENTER]", ESC & "a" & ChrW(0)},
-            {"[CUT]", GS & "V" & ChrW(0)}}
+            {"[CUT]", GS & "V" & ChrW(0)},
+            {"[BARCODE]", GS & "k" & ChrW(4)}, {"[/BARCODE]", ChrW(0)}}
 
         Public Sub New(ByVal owner As Object, ByVal printerType As ePOSPrinterType, Optional ByVal image As Image = Nothing)
         End Sub
