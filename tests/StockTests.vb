@@ -199,6 +199,23 @@ Public Class StockTests
     End Sub
 
     <Fact>
+    Public Sub Lagerbuchung_LvOnThePrice_IsThePriceTheSaveStores()
+        TestDb.Execute("insert into ofvars (Name, Wert) values ('KURS_EUR_LEV', '1956') on duplicate key update Wert = '1956'")
+        TestDb.Execute("delete from lagerlagerbuchung")
+
+        Using form As New Lagerbuchung()
+            form.Show()
+            form.ButtonPositionEinfuegen.PerformClick()
+            form.Preis_NettoTextBox.Text = "100"
+            form.Calculator1.ButtonLv.PerformClick()
+            form.BindingNavigatorSaveItem.PerformClick()
+        End Using
+
+        Assert.Equal(195.6, CDbl(TestDb.Scalar("select EKPreis from lagerlagerbuchung")))
+        TestDb.Execute("delete from lagerlagerbuchung")
+    End Sub
+
+    <Fact>
     Public Sub Translate_English_TakesDictionaryTexts_UnknownTextsStay()
         TestDb.Execute("delete from ofdictionary where DEU in ('Bewegungsart', 'Einbuchen')")
         TestDb.Execute("insert into ofdictionary (DEU, ENG, BUL) values ('Bewegungsart', 'Movement', 'Движение')")

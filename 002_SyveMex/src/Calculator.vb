@@ -20,6 +20,7 @@ Public Class Calculator
                 Dim Value As Decimal = CDec(TextBoxMoney.Text)
                 ' Rounds to whole units, e.g. 100 / 1.955 = 51.15 shows 51.
                 TextBoxMoney.Text = Decimal.Round(Value / Kurs)
+                Uebernehmen()
             End If
         Catch ex As Exception
             ModuleMessages.HandleAppError(ex, Nothing)
@@ -33,10 +34,18 @@ Public Class Calculator
                 Dim Value As Decimal = CDec(TextBoxMoney.Text)
                 ' Rounds half to even at two places, e.g. 51 * 1.955 = 99.705 shows 99.70.
                 TextBoxMoney.Text = Decimal.Round(Value * Kurs, 2)
+                Uebernehmen()
             End If
         Catch ex As Exception
             ModuleMessages.HandleAppError(ex, Nothing)
         End Try
+    End Sub
+
+    ''' <summary>Writes the converted amount into the field the box is bound to, as leaving the box after typing it would.</summary>
+    Private Sub Uebernehmen()
+        For Each b As Binding In TextBoxMoney.DataBindings
+            b.WriteValue()
+        Next
     End Sub
 
     Private Sub Calculator_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
