@@ -59,7 +59,7 @@ Public Class PopUpTests
     End Function
 
     <Fact>
-    Public Sub ShowPopUp_QueuesNeuAndPrint_AbschliessenOnlyBySetting()
+    Public Sub ShowPopUp_QueuesNeuAndPrint_AbschliessenOnlyBySetting_ShowPopUp2WithoutRequestCommandsQueuesNothing()
         Dim pop As PopUp = Show(9101)
         Assert.True(pop.Visible)
         Assert.Equal("AU-9101", pop.LabelTypNummer.Text)
@@ -70,15 +70,22 @@ Public Class PopUpTests
         SetVarValueBool(PopUp.ONLINE_ORDERS_SOFORT_ABSCHLIESSEN, True)
         Show(9101)
         Assert.Equal({IntraSellCommands.Neu, IntraSellCommands.Print, IntraSellCommands.Abschliessen}, QueuedCommands())
+
+        TestDb.Execute("delete from tasks")
+        Using caller As New PopUp
+            Assert.True(caller.ShowPopUp2("Shop", "T-9101", "AU", 9101, "Zustellung", Nothing, False).Visible)
+        End Using
+        Assert.Empty(Queued())
     End Sub
 
     <Fact>
-    Public Sub ShowError_ShowsPopUpWithoutDocumentActions_QueuesNothing()
+    Public Sub ShowError_ShowsPopUpWithItsMessageWithoutDocumentActions_QueuesNothing()
         PopUp.ShowError("Shop", "T-9102", "Artikel unbekannt", Nothing)
         Dim pop As PopUp = Application.OpenForms.OfType(Of PopUp).Last()
         Assert.True(pop.Visible)
         Assert.False(pop.ButtonPrint.Enabled)
         Assert.False(pop.ButtonAnsehen.Enabled)
+        Assert.Equal("Artikel unbekannt", pop.LabelZustllzeit.Text)
         Assert.Empty(Queued())
     End Sub
 

@@ -18,7 +18,7 @@ Public Class PopUp
     Private SoundPlayer As New SoundPlayer(Me)
     Public Shared POPUP_NICHT_ZEIGEN As String = "POPUP_NICHT_ZEIGEN"
 
-    Public Shared Function ShowPopUp(ExtSystem As String, ExtSystemOrderId As String, Typ As String, Nummer As Integer, TransportMethode As String, ExtSystemImage As Image) As PopUp
+    Public Shared Function ShowPopUp(ExtSystem As String, ExtSystemOrderId As String, Typ As String, Nummer As Integer, TransportMethode As String, ExtSystemImage As Image, Optional RequestCommands As Boolean = True) As PopUp
         Try
 
             Dim pop = New PopUp With {
@@ -27,6 +27,7 @@ Public Class PopUp
                 .Typ = Typ,
                 .Nummer = Nummer,
                 .Zustellzeit = TransportMethode,
+                .RequestCommands = RequestCommands,
                 .TopMost = True}
             pop.PictureBoxSystem.Image = ExtSystemImage
             CheckDelayedDelivery(pop, TransportMethode)
@@ -81,7 +82,7 @@ Public Class PopUp
     Public Function ShowPopUp2(ExtSystem As String, ExtSystemOrderId As String, Typ As String, Nummer As Integer, TransportMethode As String, ExtSystemImage As Image, Optional RequestCommands As Boolean = True) As PopUp
         Try
             Me.RequestCommands = RequestCommands
-            Return ShowPopUp(ExtSystem, ExtSystemOrderId, Typ, Nummer, TransportMethode, ExtSystemImage)
+            Return ShowPopUp(ExtSystem, ExtSystemOrderId, Typ, Nummer, TransportMethode, ExtSystemImage, RequestCommands)
         Catch ex As Exception
             Return Nothing
         End Try
@@ -121,7 +122,7 @@ Public Class PopUp
         Try
 
             Dim pop = New PopUp With {
-            .ExtSystem = extSystem & " order: " & ExtSystemOrderId, .RequestCommands = False}
+            .ExtSystem = extSystem & " order: " & ExtSystemOrderId, .Zustellzeit = ErrorMsg, .RequestCommands = False}
 
             pop.DisableActions()
             pop.TopMost = True
