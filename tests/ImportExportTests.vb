@@ -72,6 +72,10 @@ Public Class ImportExportTests
 
             Assert.NotEqual(idnr, CreateOrUpdateCustomer("Shop", "X" & idnr, name, "Eva", "", "Ringstrasse 1", 43, "1010", "Wien", "01 999", "0664 2", "", "", "Handel", "Zustellung"))
             Assert.Equal(2L, TestDb.Scalar("SELECT COUNT(*) FROM ofadressen WHERE Name = @p0", name))
+
+            ' A number with brackets and dashes is stored as it is compared, so importing it again finds the customer.
+            Dim klammern As Integer = CreateOrUpdateCustomer("Shop", "", name, "Max", "", "Ringstrasse 1", 43, "1010", "Wien", "(01) 777-1", "(0664) 3", "", "", "Handel", "Zustellung")
+            Assert.Equal(klammern, CreateOrUpdateCustomer("Shop", "", name, "Max", "", "Ringstrasse 1", 43, "1010", "Wien", "(01) 777-1", "(0664) 3", "", "", "Handel", "Zustellung"))
         Finally
             TestDb.Execute("DELETE s FROM `ofadressen-settings` s JOIN ofadressen a ON s.IDNR = a.IDNR WHERE a.Name = @p0; DELETE FROM ofadressen WHERE Name = @p0", name)
         End Try

@@ -39,99 +39,109 @@ Public Module ImportKunden
         Else
             conn = CurrentDB
         End If
-        Dim ds As New dsAdressen
-        Dim da As New dsAdressenTableAdapters.ofadressenTableAdapter
-        Dim dt As New dsAdressen.ofadressenDataTable
+        Try
+            Dim ds As New dsAdressen
+            Dim da As New dsAdressenTableAdapters.ofadressenTableAdapter
+            Dim dt As New dsAdressen.ofadressenDataTable
 
-        Dim daWeitere As New dsAdressenTableAdapters.ofadressen_weitereTableAdapter
-        Dim dtWeitere As New dsAdressen._ofadressen_weitereDataTable
+            Dim daWeitere As New dsAdressenTableAdapters.ofadressen_weitereTableAdapter
+            Dim dtWeitere As New dsAdressen._ofadressen_weitereDataTable
 
-        Dim daSettings As New dsAdressenTableAdapters.ofadressen_settingsTableAdapter
+            Dim daSettings As New dsAdressenTableAdapters.ofadressen_settingsTableAdapter
 
-        da.Connection = conn
-        daWeitere.Connection = conn
-        daSettings.Connection = conn
-
-
-        ' A match needs the surname, an address starting with Adresse, and the telephone or mobile
-        ' number.
-        Dim SQL As New MySqlCommand("select idnr from ofAdressen where Name like @Name and (Tel like @Tel or Mobil like @Mobil) and Adresse like @Adresse")
-        SQL.Parameters.AddWithValue("Name", Nachname)
-        ' Numbers are compared after StripTel, so they must match the stored form with only
-        ' digits, spaces and '+'.
-        SQL.Parameters.AddWithValue("Tel", StripTel(Tel))
-        SQL.Parameters.AddWithValue("Mobil", StripTel(Mobil))
-        SQL.Parameters.AddWithValue("Adresse", Adresse & "%")
-        SQL.Connection = conn
-
-        Dim IDNR = intrasell.vars.FirstRow(SQL)
-
-        If IDNR IsNot Nothing Then
-            da.FillByIDNR(dt, CInt(IDNR))
-        End If
+            da.Connection = conn
+            daWeitere.Connection = conn
+            daSettings.Connection = conn
 
 
-        ' No match, or the matched IDNR no longer loads, so a new address is created.
-        If dt.Rows.Count = 0 Then ' should be new
-            WriteLog("Create customer with Vorname " & Vorname & ", Nachname " & Nachname & ", Tel" & Tel)
-            Dim dr = ds.ofadressen.NewofadressenRow
-            Dim drSettings As dsAdressen._ofadressen_settingsRow
+            ' A match needs the surname, an address starting with Adresse, and the telephone or mobile
+            ' number.
+            Dim SQL As New MySqlCommand("select idnr from ofAdressen where Name like @Name and (Tel like @Tel or Mobil like @Mobil) and Adresse like @Adresse")
+            SQL.Parameters.AddWithValue("Name", Nachname)
+            ' Numbers are compared after StripTel, so they must match the stored form with only
+            ' digits, spaces and '+'.
+            SQL.Parameters.AddWithValue("Tel", StripTel(Tel))
+            SQL.Parameters.AddWithValue("Mobil", StripTel(Mobil))
+            SQL.Parameters.AddWithValue("Adresse", Adresse & "%")
+            SQL.Connection = conn
 
-            ' A generated id is drawn first and is kept unless the numeric ExternalId below is
-            ' still unused.
-            IDNR = intrasell.vars.NextId("ofAdressen", "IDNR", "", True)
+            Dim IDNR = intrasell.vars.FirstRow(SQL)
 
-            If IsNumeric(ExternalId) Then
-                If FirstRow("select 'X' from ofAdressen where idnr=" & ExternalId) Is Nothing Then ' if id unused use externalid as id! :-)
-                    IDNR = ExternalId
+            If IDNR IsNot Nothing Then
+                da.FillByIDNR(dt, CInt(IDNR))
+            End If
+
+
+            ' No match, or the matched IDNR no longer loads, so a new address is created.
+            If dt.Rows.Count = 0 Then ' should be new
+                WriteLog("Create customer with Vorname " & Vorname & ", Nachname " & Nachname & ", Tel" & Tel)
+                Dim dr = ds.ofadressen.NewofadressenRow
+                Dim drSettings As dsAdressen._ofadressen_settingsRow
+
+                ' A generated id is drawn first and is kept unless the numeric ExternalId below is
+                ' still unused.
+                IDNR = intrasell.vars.NextId("ofAdressen", "IDNR", "", True)
+
+                If IsNumeric(ExternalId) Then
+                    If FirstRow("select 'X' from ofAdressen where idnr=" & ExternalId) Is Nothing Then ' if id unused use externalid as id! :-)
+                        IDNR = ExternalId
+                    End If
+                End If
+
+                dr.Status = "Neu"
+                dr.IDNR = IDNR
+                dr.Firma = Firma
+                dr.Name = Nachname
+                dr.Vorname = Vorname
+                dr.Tel = StripTel(Tel)
+                dr.Mobil = StripTel(Mobil)
+                dr.Email = Email
+                dr.BHReferenz = ExtSystem
+                dr.Adresse = Adresse
+                dr.Land = Land
+                dr.PLZ = PLZ
+                dr.Ort = Ort
+                dr.UID = UID
+                ' The external id is kept in EUNummer and the source system in BHReferenz.
+                dr.EUNummer = ExternalId
+                dr.AngelegtAn = Now
+                ds.ofadressen.Rows.Add(dr)
+
+                drSettings = ds._ofadressen_settings.New_ofadressen_settingsRow
+                drSettings.IDNR = IDNR
+                drSettings.Kundengruppe = Kundengruppe
+                drSettings.Preisliste = Preisliste
+
+                ds._ofadressen_settings.Rows.Add(drSettings)
+
+            Else
+                WriteLog("won't update, customer exists " & Nachname & " " & Tel)
+                ' The existing row is only loaded, so the Update calls below write nothing for it.
+                da.FillByIDNR(ds.ofadressen, IDNR)
+            End If
+
+            da.Update(ds.ofadressen)
+            ' Nothing is added to ofadressen_weitere here, so this Update has no rows to write.
+            daWeitere.Update(ds._ofadressen_weitere)
+            daSettings.Update(ds._ofadressen_settings)
+
+            If starteTransaktion Then
+                If Transaction IsNot Nothing Then
+                    Transaction.Commit()
+                    SQL.Connection.Close()
                 End If
             End If
 
-            dr.Status = "Neu"
-            dr.IDNR = IDNR
-            dr.Firma = Firma
-            dr.Name = Nachname
-            dr.Vorname = Vorname
-            dr.Tel = Tel
-            dr.Mobil = Mobil
-            dr.Email = Email
-            dr.BHReferenz = ExtSystem
-            dr.Adresse = Adresse
-            dr.Land = Land
-            dr.PLZ = PLZ
-            dr.Ort = Ort
-            dr.UID = UID
-            ' The external id is kept in EUNummer and the source system in BHReferenz.
-            dr.EUNummer = ExternalId
-            dr.AngelegtAn = Now
-            ds.ofadressen.Rows.Add(dr)
-
-            drSettings = ds._ofadressen_settings.New_ofadressen_settingsRow
-            drSettings.IDNR = IDNR
-            drSettings.Kundengruppe = Kundengruppe
-            drSettings.Preisliste = Preisliste
-
-            ds._ofadressen_settings.Rows.Add(drSettings)
-
-        Else
-            WriteLog("won't update, customer exists " & Nachname & " " & Tel)
-            ' The existing row is only loaded, so the Update calls below write nothing for it.
-            da.FillByIDNR(ds.ofadressen, IDNR)
-        End If
-
-        da.Update(ds.ofadressen)
-        ' Nothing is added to ofadressen_weitere here, so this Update has no rows to write.
-        daWeitere.Update(ds._ofadressen_weitere)
-        daSettings.Update(ds._ofadressen_settings)
-
-        If starteTransaktion Then
-            If Transaction IsNot Nothing Then
-                Transaction.Commit()
-                SQL.Connection.Close()
+            Return IDNR
+        Catch
+            If Transaction IsNot Nothing AndAlso Transaction.Connection IsNot Nothing Then Transaction.Rollback()
+            Throw
+        Finally
+            If starteTransaktion Then
+                If Transaction IsNot Nothing Then Transaction.Dispose()
+                conn.Close()
             End If
-        End If
-
-        Return IDNR
+        End Try
 
     End Function
 
