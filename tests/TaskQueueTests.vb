@@ -39,14 +39,29 @@ Public Class TaskQueueTests
     End Sub
 
     <Fact>
-    Public Sub UnknownTask_IsDeletedUnrun_LaterTaskWaits()
+    Public Sub UnknownTaskAndTaskWithoutParameter_AreDeletedUnrun_LaterTaskWaits()
+        ModuleTasks.AddTask("UnbekannterTask", Nothing)
         ModuleTasks.AddTask("UnbekannterTask", "AU-6")
         SyveMex_Base.ModuleGlobal.RequestCommandMitZeitpunktDerAusfuehrung(New IntraSellVorgangCommand With {.command = IntraSellCommands.Neu, .Typ = "AU", .Nummer = 6}, Now.AddHours(1))
 
+        Assert.Equal(2L, RunTasks(True))
         Assert.Equal(1L, RunTasks(True))
         Assert.Empty(received)
         Assert.Equal(1L, RunTasks(True))
         Assert.Empty(received)
+    End Sub
+
+    <Fact>
+    Public Sub ExecuteTasksCalledAgainByAListener_IsSkipped_TheRunningTaskRunsOnceAndIsDeleted()
+        SyveMex_Base.ModuleGlobal.RequestCommand(New IntraSellVorgangCommand With {.command = IntraSellCommands.Print, .Typ = "AU", .Nummer = 7})
+        Dim nochmal As SyveMex_Base.ModuleGlobal.CommandRequestEventEventHandler = Sub(cmd) ModuleTasks.ExecuteTasks(True)
+        AddHandler SyveMex_Base.ModuleGlobal.CommandRequestEvent, nochmal
+        Try
+            Assert.Equal(0L, RunTasks(True))
+        Finally
+            RemoveHandler SyveMex_Base.ModuleGlobal.CommandRequestEvent, nochmal
+        End Try
+        Assert.Single(received)
     End Sub
 
 End Class

@@ -61,12 +61,14 @@ Public Module ModuleTasks
     End Sub
 
     Public Sub ExecuteTasks(PcHatSignaturEinheit As Boolean)
+        Dim alreadyRunning As Boolean = False
         Try
             Try
                 ' Skips the run if this host is already executing.
                 If ExecutionInProcessProperty = True Then
                     'evtl. wird die Execute öfters vom Listener-> ist aber sehr wahrscheinlich das gleiche Ereignis, das trifft auf alle Listener zu
                     WriteLog("ExecuteTasks bereits in Arbeit")
+                    alreadyRunning = True
                     Exit Sub
                 End If
 
@@ -93,11 +95,11 @@ Public Module ModuleTasks
                 If tasks.Rows.Count > 0 Then
                     Dim oneTask = tasks.Rows(0)
 
-                    ' A NULL Task or Parameter fails the String conversion before execution. The
-                    ' outer Catch logs it, and the row is not deleted.
+                    ' A NULL Task or Parameter is read as an empty string, so the row is still
+                    ' handled and deleted.
                     Dim ID As Integer = oneTask("ID")
-                    Dim task As String = oneTask("Task")
-                    Dim parameters As String = oneTask("Parameter")
+                    Dim task As String = oneTask("Task").ToString()
+                    Dim parameters As String = oneTask("Parameter").ToString()
 
                     ExecutionInProcessProperty = True
 
@@ -127,13 +129,13 @@ Public Module ModuleTasks
             End Try
 
         Finally
-            If conn IsNot Nothing Then
+            If conn IsNot Nothing AndAlso Not alreadyRunning Then
                 conn.Close()
             End If
 
-            ' Finally runs on every exit, including both early Exit Sub paths above, so the flag
-            ' is always cleared.
-            ExecutionInProcessProperty = False
+            ' Finally runs on every exit. The flag is cleared unless another run on this host
+            ' already held it.
+            If Not alreadyRunning Then ExecutionInProcessProperty = False
 
         End Try
     End Sub
