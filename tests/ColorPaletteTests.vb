@@ -4,7 +4,7 @@
 Public Class ColorPaletteTests
 
     <Fact>
-    Public Sub ClickOnThePalette_PicksThePixelsColour_FertigClearsIt()
+    Public Sub ClickOnThePalette_PicksThePixelsColour_FertigConfirmsIt()
         Using fenster As New Form With {.ClientSize = New Size(300, 300)}
             Dim palette As New ucColorPalette With {.Dock = DockStyle.Fill}
             fenster.Controls.Add(palette)
@@ -21,6 +21,7 @@ Public Class ColorPaletteTests
             Assert.True(palette.ButtonFertig.Enabled)
             palette.ButtonFertig.PerformClick()
             Assert.False(palette.ButtonFertig.Enabled)
+            Assert.Equal(erwartet.ToArgb(), palette.SelectedColor.ToArgb())
         End Using
     End Sub
 

@@ -18,9 +18,8 @@ Public Class ucColorPalette
     End Sub
 
     Private Sub ButtonFertig_Click(sender As Object, e As EventArgs) Handles ButtonFertig.Click
-        ' Clicking Fertig clears the selection, so the button stays disabled until the next
+        ' Clicking Fertig confirms the selection, and the button stays disabled until the next
         ' palette click.
-        SelectedColor = Nothing
-        ButtonFertig.Enabled = SelectedColor <> Nothing
+        ButtonFertig.Enabled = False
     End Sub
 End Class
