@@ -20,8 +20,9 @@ Public Class ucDokument
 
             DokumentLoeschen(Me.Id)
 
-            ' No reload follows; the control stays and only its text shows the deletion.
+            ' No reload follows; the control stays, its text shows the deletion and the link is disabled.
             Me.LinkDokumentName.Text = "Gelöscht"
+            Me.LinkDokumentName.Enabled = False
 
         Catch ex As Exception
             HandleAppError(ex)
