@@ -26,7 +26,12 @@ where TabelleName=@TabelleName and FilterString=@FilterString order by Id"
                 Dim rs As DataTable = OpenRecordsetInMemory(cmd)
 
                 'Neue Dokumente hinzufügen
+                Dim alteDokumente(FlowLayoutPanel1.Controls.Count - 1) As Control
+                FlowLayoutPanel1.Controls.CopyTo(alteDokumente, 0)
                 FlowLayoutPanel1.Controls.Clear()
+                For Each altesDokument As Control In alteDokumente
+                    altesDokument.Dispose()
+                Next
 
                 For Each row As DataRow In rs.Rows
 
@@ -50,14 +55,15 @@ where TabelleName=@TabelleName and FilterString=@FilterString order by Id"
 
         Try
 
-            Dim FENSTER As New OpenFileDialog
-            FENSTER.ShowDialog()
+            Using FENSTER As New OpenFileDialog
+                FENSTER.ShowDialog()
 
-            ' Each click makes a new dialog, so FileName stays empty when the user cancels.
-            If FENSTER.FileName <> "" Then
-                DokumentSpeichern(Me.TabelleName, Me.FilterString, FENSTER.FileName)
-                LadeDaten()
-            End If
+                ' Each click makes a new dialog, so FileName stays empty when the user cancels.
+                If FENSTER.FileName <> "" Then
+                    DokumentSpeichern(Me.TabelleName, Me.FilterString, FENSTER.FileName)
+                    LadeDaten()
+                End If
+            End Using
         Catch ex As Exception
             HandleAppError(ex)
         End Try
