@@ -13,7 +13,7 @@ Public Class AppConfigFileSettings
                     ' Matching is by attribute position: the first attribute is taken as the
                     ' name and the second gets the new value, so attribute order in the file
                     ' matters.
-                    If ((node.Attributes(0).Value = KeyName)) Then
+                    If node.Attributes IsNot Nothing AndAlso node.Attributes.Count > 1 AndAlso ((node.Attributes(0).Value = KeyName)) Then
                         node.Attributes(1).Value = KeyValue
                     End If
                 Next
