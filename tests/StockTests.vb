@@ -1,4 +1,4 @@
-Imports System.IO
+﻿Imports System.IO
 Imports System.Reflection
 Imports SyveMex
 
@@ -179,7 +179,7 @@ Public Class StockTests
     End Sub
 
     <Fact>
-    Public Sub Calculator_ConvertsBothWaysWithTheStoredRate()
+    Public Sub Calculator_ConvertsBothWaysWithTheStoredRate_ElseWithTheDefault()
         TestDb.Execute("insert into ofvars (Name, Wert) values ('KURS_EUR_LEV', '1955') on duplicate key update Wert = '1955'")
 
         Using form As New Form(), money As New TextBox With {.Text = "100"}, calculator As New Calculator()
@@ -195,6 +195,12 @@ Public Class StockTests
             ' 51 * 1.955 = 99.705, rounded half to even.
             calculator.ButtonLv.PerformClick()
             Assert.Equal(99.7D, CDec(money.Text))
+
+            ' Without a stored rate the default is 1.995: 100 / 1.995 = 50.13.
+            TestDb.Execute("delete from ofvars where Name = 'KURS_EUR_LEV'")
+            money.Text = "100"
+            calculator.ButtonEur.PerformClick()
+            Assert.Equal("50", money.Text)
         End Using
     End Sub
 

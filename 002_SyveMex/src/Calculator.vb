@@ -15,7 +15,7 @@ Public Class Calculator
     Private Sub ButtonEur_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEur.Click
         Try
             ' The configured value is divided by 1000, so a stored 1955 gives a rate of 1.955.
-            Kurs = FunctionsVars.VarValue_Default("KURS_EUR_LEV", "1.995") / 1000D
+            Kurs = FunctionsVars.VarValue_Default("KURS_EUR_LEV", "1995") / 1000D
             If IsNumeric(TextBoxMoney.Text) Then
                 Dim Value As Decimal = CDec(TextBoxMoney.Text)
                 ' Rounds to whole units, e.g. 100 / 1.955 = 51.15 shows 51.
@@ -29,7 +29,7 @@ Public Class Calculator
 
     Private Sub ButtonLv_Click(sender As System.Object, e As System.EventArgs) Handles ButtonLv.Click
         Try
-            Kurs = FunctionsVars.VarValue_Default("KURS_EUR_LEV", "1.995") / 1000D
+            Kurs = FunctionsVars.VarValue_Default("KURS_EUR_LEV", "1995") / 1000D
             If IsNumeric(TextBoxMoney.Text) Then
                 Dim Value As Decimal = CDec(TextBoxMoney.Text)
                 ' Rounds half to even at two places, e.g. 51 * 1.955 = 99.705 shows 99.70.
