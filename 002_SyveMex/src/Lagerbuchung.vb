@@ -183,7 +183,7 @@ Public Class Lagerbuchung
             Dim scmd As New MySql.Data.MySqlClient.MySqlCommand("select Seriennummer from grArtikel where ArtNr=@ArtNr")
             scmd.Parameters.AddWithValue("ArtNr", oRow.ArtNr)
             Dim S = FirstRow(scmd)
-            If TypeOf S Is Boolean And S Then
+            If TypeOf S Is Boolean AndAlso S Then
                 MsgBox("ArtNr '" & oRow.ArtNr & "' benötigt eine Seriennummer. " & vbCr & " Bitte Lieferant auswählen." & vbCr & " Das Programm wird Barcodes generieren.", MsgBoxStyle.Information)
                 cbDruckeBarcode.Checked = True
             End If
