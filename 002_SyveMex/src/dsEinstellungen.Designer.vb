@@ -298,7 +298,7 @@ Partial Public Class dsEinstellungen
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitExpressions()
-        Me.ofvars.IsBooleanValueColumn.Expression = "Wert='True' or Wert = ' False'"
+        Me.ofvars.IsBooleanValueColumn.Expression = "Wert='True' or Wert = 'False'"
     End Sub
     
     '''<summary>
@@ -518,7 +518,7 @@ Partial Public Class dsEinstellungen
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitExpressions()
-            Me.IsBooleanValueColumn.Expression = "Wert='True' or Wert = ' False'"
+            Me.IsBooleanValueColumn.Expression = "Wert='True' or Wert = 'False'"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
