@@ -170,8 +170,8 @@ Namespace dsLagerTableAdapters
                 ".Bezeichnung1,  grartikel.Beschreibung,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"grartikel.PreisATS,   `grartikel-kategori"& _ 
                 "en`.Name AS Kategorie, `grartikel-lagerort`.LagerOrt, `grartikel-lagerbestand`.La"& _ 
                 "gerBestand, `grartikel-lagerbestand`.ReserviertStk, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                  "& _ 
-                "       `grartikel-lagerbestand`.MaxStk, - `grartikel-lagerbestand`.Reserviert"& _ 
-                "Stk + `grartikel-lagerbestand`.LagerBestand AS FehlendeStk, `grartikel-lagerbest"& _ 
+                "       `grartikel-lagerbestand`.MaxStk, `grartikel-lagerbestand`.MaxStk + `grartikel-lagerbestand`.Reserviert"& _ 
+                "Stk - `grartikel-lagerbestand`.LagerBestand AS FehlendeStk, `grartikel-lagerbest"& _ 
                 "and`.AktuellerWert, `grartikel-lagerbestand`.LagerKosten, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      "& _ 
                 "   `grartikel-lagerbestand`.Datum, `grartikel-lagerbestand`.Einheiten, `grarti"& _ 
                 "kel-lagerbestand`.GewichtBrutto, `grartikel-lagerbestand`.GewichtNetto, `grartik"& _ 
