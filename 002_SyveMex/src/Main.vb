@@ -123,8 +123,9 @@ Public Class Main
 #Region "Drucker und Kassa"
 	Private Sub DateiDruckenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DateiDruckenToolStripMenuItem.Click
 		Try
-			Dim fenster As New OpenFileDialog
-			If fenster.ShowDialog() = DialogResult.OK Then PrintFile(fenster.FileName)
+			Using fenster As New OpenFileDialog
+				If fenster.ShowDialog() = DialogResult.OK Then PrintFile(fenster.FileName)
+			End Using
 		Catch ex As Exception
 			HandleAppError(ex)
 		End Try
@@ -168,8 +169,9 @@ Public Class Main
 		Try
 			Dim vorgang As String = InputBox("Vorgang (Typ-Nummer)", "Vorgang registrieren")
 			If Not vorgang.Contains("-") Then Exit Sub
-			Dim fenster As New OpenFileDialog With {.Title = "Druckdatei"}
-			If fenster.ShowDialog() = DialogResult.OK Then RegKassaUeberleitung(vorgang.Split("-")(0), CInt(vorgang.Split("-")(1)), fenster.FileName)
+			Using fenster As New OpenFileDialog With {.Title = "Druckdatei"}
+				If fenster.ShowDialog() = DialogResult.OK Then RegKassaUeberleitung(vorgang.Split("-")(0), CInt(vorgang.Split("-")(1)), fenster.FileName)
+			End Using
 		Catch ex As Exception
 			HandleAppError(ex)
 		End Try
@@ -187,8 +189,9 @@ Public Class Main
 #Region "Daten"
 	Private Sub ArtikelExportierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArtikelExportierenToolStripMenuItem.Click
 		Try
-			Dim fenster As New SaveFileDialog With {.Filter = "CSV|*.csv"}
-			If fenster.ShowDialog() = DialogResult.OK Then File.WriteAllText(fenster.FileName, ExportArtikelCSV())
+			Using fenster As New SaveFileDialog With {.Filter = "CSV|*.csv"}
+				If fenster.ShowDialog() = DialogResult.OK Then File.WriteAllText(fenster.FileName, ExportArtikelCSV())
+			End Using
 		Catch ex As Exception
 			HandleAppError(ex)
 		End Try
@@ -199,8 +202,9 @@ Public Class Main
 	''' </summary>
 	Private Sub ArtikelImportierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArtikelImportierenToolStripMenuItem.Click
 		Try
-			Dim fenster As New OpenFileDialog With {.Filter = "CSV|*.csv"}
-			If fenster.ShowDialog() = DialogResult.OK Then ArtikelAusCsv(fenster.FileName)
+			Using fenster As New OpenFileDialog With {.Filter = "CSV|*.csv"}
+				If fenster.ShowDialog() = DialogResult.OK Then ArtikelAusCsv(fenster.FileName)
+			End Using
 		Catch ex As Exception
 			HandleAppError(ex)
 		End Try
@@ -217,11 +221,12 @@ Public Class Main
 	''' </summary>
 	Private Sub KundenImportierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KundenImportierenToolStripMenuItem.Click
 		Try
-			Dim fenster As New OpenFileDialog With {.Filter = "CSV|*.csv"}
-			If fenster.ShowDialog() <> DialogResult.OK Then Exit Sub
-			For Each f As String() In LeseCsv(fenster.FileName)
-				CreateOrUpdateCustomer(f(0), f(1), f(2), f(3), f(4), f(5), CInt(f(6)), f(7), f(8), f(9), f(10), f(11), f(12), f(13), f(14))
-			Next
+			Using fenster As New OpenFileDialog With {.Filter = "CSV|*.csv"}
+				If fenster.ShowDialog() <> DialogResult.OK Then Exit Sub
+				For Each f As String() In LeseCsv(fenster.FileName)
+					CreateOrUpdateCustomer(f(0), f(1), f(2), f(3), f(4), f(5), CInt(f(6)), f(7), f(8), f(9), f(10), f(11), f(12), f(13), f(14))
+				Next
+			End Using
 		Catch ex As Exception
 			HandleAppError(ex)
 		End Try
@@ -249,10 +254,11 @@ Public Class Main
 
 	Private Sub ArchivEntpackenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArchivEntpackenToolStripMenuItem.Click
 		Try
-			Dim fenster As New OpenFileDialog With {.Filter = "ZIP|*.zip"}
-			If fenster.ShowDialog() <> DialogResult.OK Then Exit Sub
-			Dim ordner As String = InputBox("Zielordner", "Archiv entpacken", Path.GetDirectoryName(fenster.FileName))
-			If ordner <> "" Then ExtractZipFile(fenster.FileName, InputBox("Kennwort (leer: keines)", "Archiv entpacken"), ordner)
+			Using fenster As New OpenFileDialog With {.Filter = "ZIP|*.zip"}
+				If fenster.ShowDialog() <> DialogResult.OK Then Exit Sub
+				Dim ordner As String = InputBox("Zielordner", "Archiv entpacken", Path.GetDirectoryName(fenster.FileName))
+				If ordner <> "" Then ExtractZipFile(fenster.FileName, InputBox("Kennwort (leer: keines)", "Archiv entpacken"), ordner)
+			End Using
 		Catch ex As Exception
 			HandleAppError(ex)
 		End Try
