@@ -27,13 +27,13 @@ Public Module ModuleTasks
     Private Property ExecutionInProcessProperty As Boolean
         Get
             If IsSingleClientInstallation Then
-                Return _ExecitionInProcess
+                Return _ExecutionInProcess
             End If
 
             Return VarValue_Default(EXECUTION_IN_PROCESS, False, conn)
         End Get
         Set(value As Boolean)
-            _ExecitionInProcess = value
+            _ExecutionInProcess = value
 
             If Not IsSingleClientInstallation Then
                 SetVarValueBool(EXECUTION_IN_PROCESS, value, conn)
@@ -43,7 +43,7 @@ Public Module ModuleTasks
     End Property
 
 
-    Private _ExecitionInProcess As Boolean = False
+    Private _ExecutionInProcess As Boolean = False
     ''' <summary>
     ''' Clears this host's flag at startup, so a True left by an interrupted run cannot block
     ''' execution. The flag key includes the host name, so it only guards runs on the same PC.

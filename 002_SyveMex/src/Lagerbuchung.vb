@@ -110,7 +110,7 @@ Public Class Lagerbuchung
     ''' Fires once for the button losing its check and once for the one gaining it; both calls read
     ''' the same final state.
     ''' </summary>
-    Private Sub GroupBoxBewegungsart_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LagerkostenRadioButton.CheckedChanged, AusgangRadioButton.CheckedChanged, EingangRadioButton.CheckedChanged
+    Private Sub Bewegungsart_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LagerkostenRadioButton.CheckedChanged, AusgangRadioButton.CheckedChanged, EingangRadioButton.CheckedChanged
         Bewegungsart_AfterUpdate()
     End Sub
     Private Sub Bewegungsart_AfterUpdate()
@@ -207,12 +207,12 @@ Public Class Lagerbuchung
             ModuleMessages.HandleAppError(ex, Nothing)
         End Try
     End Sub
-    Private Sub SerienNrOriginal_TextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SerienNrOriginal_TextBox.KeyUp
+    Private Sub SerienNrOriginal_TextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SerienNrOriginal_TextBox.KeyUp
         Try
             ' With the setting at "False", every key release triggers the lookup instead of
             ' waiting for Return.
-            Dim RutuirnEingeben As Boolean = VarValue_Default("BARCODE_SCANNER_SENDS_RUTURN", "True") = "True"
-            If Not RutuirnEingeben Or e.KeyValue = Keys.Return Then
+            Dim ReturnEingeben As Boolean = VarValue_Default("BARCODE_SCANNER_SENDS_RUTURN", "True") = "True"
+            If Not ReturnEingeben Or e.KeyValue = Keys.Return Then
                 cbDruckeBarcode.Checked = True ' falls von Hand eingegeben
                 Dim Seriennummer = sender.Text
                 Dim o = GetArtNrNachSeriennummer(Seriennummer)

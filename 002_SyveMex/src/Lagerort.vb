@@ -2,7 +2,7 @@ Imports SyveMex_Base
 
 Public Class Lagerort
 
-    Private Sub Grartikel_einheitenBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorSaveItem.Click
+    Private Sub BindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorSaveItem.Click
         Try
             ' Validate and EndEdit commit the cell still being edited; without them Update skips
             ' that change.
@@ -16,7 +16,7 @@ Public Class Lagerort
 
     End Sub
 
-    Private Sub Einheiten_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Lagerort_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' ClearBeforeFill is set, so Fill replaces rows instead of duplicating them.
             Me.Grartikel_lagerortTableAdapter.Fill(Me.DsLager._grartikel_lagerort)

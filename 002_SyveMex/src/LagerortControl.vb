@@ -19,7 +19,7 @@ Public Class LagerortControl
     End Property
 
 
-    Private Sub MitarbeiterControl_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub LagerortControl_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Combobox-Inhalte einstellen:
         FillComboBox(ObjektComboBox, SQL, "LagerOrt", "LagerNr")
         ' Clear the text so no location appears chosen after loading.
