@@ -52,8 +52,7 @@ Public Module ExportArtikel
                     """" & (CStr_(row("Modifikationen"))) & """"
                 sb.AppendLine(CsvLine)
             Catch ex As Exception
-                Dim msg = "Ein Fehler ist aufgetretten! Weiter? Details " & Err.Description
-                Debug.Print(msg)
+                Debug.Print("Ein Fehler ist aufgetretten! Weiter? Details " & Err.Description)
                 HandleAppError(ex, Nothing, True)
             End Try
         Next

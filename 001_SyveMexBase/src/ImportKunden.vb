@@ -45,7 +45,6 @@ Public Module ImportKunden
             Dim dt As New dsAdressen.ofadressenDataTable
 
             Dim daWeitere As New dsAdressenTableAdapters.ofadressen_weitereTableAdapter
-            Dim dtWeitere As New dsAdressen._ofadressen_weitereDataTable
 
             Dim daSettings As New dsAdressenTableAdapters.ofadressen_settingsTableAdapter
 

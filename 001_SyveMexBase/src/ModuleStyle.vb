@@ -19,9 +19,9 @@ Public Module ModuleStyle
     ''' <summary>
     ''' These defaults match the dark palette chosen in the Else branch below.
     ''' </summary>
-    Public ForeColor As Color = Color.FromArgb(225, 230, 232)
-    Public BackColor As Color = Color.FromArgb(45, 43, 44)
-    Public BackColor2 As Color = Color.FromArgb(78, 76, 77)
+    Public ForeColor As Color = GRAY_LIGHT
+    Public BackColor As Color = GRAY_DARK
+    Public BackColor2 As Color = GRAY_MEDIUM
 
     ''' <summary>
     ''' Runs once, on first use of the module. The palette is fixed then. A later DESIGN change can

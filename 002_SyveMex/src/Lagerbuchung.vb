@@ -12,7 +12,7 @@ Public Class Lagerbuchung
     Private Sub NeuePosition()
         Try
             ' AddNew makes the new row current, so the typed row below is the one just added.
-            Dim oRow As DataRowView = LagerlagerbuchungBindingSource.AddNew
+            LagerlagerbuchungBindingSource.AddNew()
 
             Dim mRow As dsLager.lagerlagerbuchungRow
             mRow = LagerlagerbuchungBindingSource.Current.row

@@ -74,7 +74,7 @@ Module ModulePOSPrinter
         If System.IO.File.Exists(qrcodeFileName) Then
             Dim qrCodeImage As System.Drawing.Image = System.Drawing.Image.FromFile(qrcodeFileName)
             Dim posPrinter As New ClassPrinter(Nothing, ClassPrinter.ePOSPrinterType.POSPRINTER_NOVADRUCK, qrCodeImage)
-            Dim logoImage As String = posPrinter.LoadImageToPOSPrinter(qrCodeImage, True)
+            posPrinter.LoadImageToPOSPrinter(qrCodeImage, True)
 
             PrintLineFeed()
         End If
@@ -97,7 +97,7 @@ Module ModulePOSPrinter
         If System.IO.File.Exists(LogoName) Then
             Dim logoImage As System.Drawing.Image = System.Drawing.Image.FromFile(LogoName)
             Dim posPrinter As New ClassPrinter(Nothing, ClassPrinter.ePOSPrinterType.POSPRINTER_NOVADRUCK, logoImage)
-            Dim logoData As String = posPrinter.LoadImageToPOSPrinter(logoImage, True)
+            posPrinter.LoadImageToPOSPrinter(logoImage, True)
 
         End If
     End Sub

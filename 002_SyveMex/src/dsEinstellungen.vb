@@ -11,9 +11,9 @@ Partial Class dsEinstellungen
         ''' caller's variable unchanged.
         ''' </summary>
         Public Function ToBooleanString(ByRef w As Boolean) As String
-            If w = CBool("True") Then
+            If w = True Then
                 Return "True"
-            ElseIf w = CBool("False") Then
+            ElseIf w = False Then
                 Return "False"
             Else
                 Return "Null"
