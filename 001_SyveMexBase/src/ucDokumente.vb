@@ -25,7 +25,6 @@ where TabelleName=@TabelleName and FilterString=@FilterString order by Id"
                 ' old list.
                 Dim rs As DataTable = OpenRecordsetInMemory(cmd)
 
-                'Neue Dokumente hinzufügen
                 Dim alteDokumente(FlowLayoutPanel1.Controls.Count - 1) As Control
                 FlowLayoutPanel1.Controls.CopyTo(alteDokumente, 0)
                 FlowLayoutPanel1.Controls.Clear()
@@ -33,6 +32,7 @@ where TabelleName=@TabelleName and FilterString=@FilterString order by Id"
                     altesDokument.Dispose()
                 Next
 
+                'Neue Dokumente hinzufügen
                 For Each row As DataRow In rs.Rows
 
                     Dim Dokument As New ucDokument

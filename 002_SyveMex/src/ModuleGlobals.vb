@@ -8,6 +8,6 @@ Public Module ModuleGlobals
     'Kundendaten aus dem Kundenauswahl auf Anmeldungsfenster
     Public KundenIDNR As Integer ' Datenbanknummer des Kunden
     Public Branche As Integer
-    Public Language As Integer '1-Deutsch; 2-Englisch; 3-Serbisch,...
+    Public Language As Integer '1-Deutsch; 2-Englisch; 3-Bulgarisch,...
 
 End Module
