@@ -182,8 +182,8 @@ Public Class Lagerbuchung
         If cbDruckeBarcode.Checked = False Then
             Dim scmd As New MySql.Data.MySqlClient.MySqlCommand("select Seriennummer from grArtikel where ArtNr=@ArtNr")
             scmd.Parameters.AddWithValue("ArtNr", oRow.ArtNr)
-            Dim S = FirstRow(scmd)
-            If TypeOf S Is Boolean AndAlso S Then
+            Dim SeriennummerNoetig = FirstRow(scmd)
+            If TypeOf SeriennummerNoetig Is Boolean AndAlso SeriennummerNoetig Then
                 MsgBox("ArtNr '" & oRow.ArtNr & "' benötigt eine Seriennummer. " & vbCr & " Bitte Lieferant auswählen." & vbCr & " Das Programm wird Barcodes generieren.", MsgBoxStyle.Information)
                 cbDruckeBarcode.Checked = True
             End If
@@ -215,14 +215,14 @@ Public Class Lagerbuchung
             If Not ReturnEingeben Or e.KeyValue = Keys.Return Then
                 cbDruckeBarcode.Checked = True ' falls von Hand eingegeben
                 Dim Seriennummer = sender.Text
-                Dim o = GetArtNrNachSeriennummer(Seriennummer)
+                Dim ArtNrText = GetArtNrNachSeriennummer(Seriennummer)
 
                 'Seriennummern nur hier einscannen. Also kein Wareneingang notwendig.
-                If o <> "" Then
-                    Dim i As Integer = o
-                    ArtikelControl1.ArtNr = i
+                If ArtNrText <> "" Then
+                    Dim ArtNr As Integer = ArtNrText
+                    ArtikelControl1.ArtNr = ArtNr
                     Dim lb As dsLager.lagerlagerbuchungRow = LagerlagerbuchungBindingSource.Current.row
-                    lb.ArtNr = i
+                    lb.ArtNr = ArtNr
                 End If
             End If
 
@@ -260,10 +260,10 @@ Public Class Lagerbuchung
         Try
             Dim oRow As dsLager.lagerlagerbuchungRow = LagerlagerbuchungBindingSource.Current.row
             If Not oRow Is Nothing Then
-                Dim Val = CType(sender, TextBox).Text
+                Dim Netto = CType(sender, TextBox).Text
                 ' An empty box is skipped, so clearing it keeps the previous Netto and Tara.
-                If Not Val = "" Then
-                    oRow.GewichtNetto = Val
+                If Not Netto = "" Then
+                    oRow.GewichtNetto = Netto
                     ' Tara follows only from Netto edits: Brutto 12.5 and Netto 10 give Tara 2.5.
                     ' Changing Brutto alone does not recompute it.
                     oRow.GewichtTara = oRow.GewichtBrutto - oRow.GewichtNetto
