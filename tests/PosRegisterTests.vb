@@ -10,13 +10,13 @@ Public Class PosRegisterTests
     End Sub
 
     <Fact>
-    Public Sub RegKassaUeberleitung_FillsThePrintFileFromTheDocument()
+    Public Sub RegKassaUeberleitung_FillsThePrintFileFromTheDocument_AFreeItemToo()
         TestDb.Execute("delete from buchvorgang where Typ = 'AR' and Nummer = 97101")
         TestDb.Execute("delete from `buchvorgang-artikel` where Typ = 'AR' and Nummer = 97101")
-        TestDb.Execute("delete from grartikel where ArtNr = 97101")
-        TestDb.Execute("insert into grartikel (ArtNr, Bezeichnung, Beschreibung) values (97101, 'Pizza', 'mit Käse')")
+        TestDb.Execute("delete from grartikel where ArtNr in (97101, 97102)")
+        TestDb.Execute("insert into grartikel (ArtNr, Bezeichnung, Beschreibung) values (97101, 'Pizza', 'mit Käse'), (97102, 'Wasser', 'gratis')")
         TestDb.Execute("insert into buchvorgang (Typ, Nummer, KundNr, Datum, SummeBrutto) values ('AR', 97101, 0, '2026-12-01 12:00:00', 24)")
-        TestDb.Execute("insert into `buchvorgang-artikel` (Typ, Nummer, ArtNr, Bezeichnung, Stk, Preis_Netto, Preis_Brutto) values ('AR', 97101, 97101, 'Pizza', 2, 10, 12)")
+        TestDb.Execute("insert into `buchvorgang-artikel` (Typ, Nummer, ArtNr, Bezeichnung, Stk, Preis_Netto, Preis_Brutto) values ('AR', 97101, 97101, 'Pizza', 2, 10, 12), ('AR', 97101, 97102, 'Wasser', 1, 0, 0)")
         Dim druckdatei As String = Path.GetTempFileName()
         File.WriteAllText(druckdatei, "Beleg [QRCODE_TEXT]|[QRCODE]|[Bemerkung]")
         Try
@@ -44,6 +44,12 @@ Public Class PosRegisterTests
         Dim nummer As Long = CLng(File.ReadAllLines("Registrierkassa.journal").Last().Split("_"c)(1))
         Assert.Equal(1L, TestDb.Scalar("select count(*) from buchvorgang where Typ = 'AR' and Nummer = @p0 and Abgeschlossen = 1 and KundNr = 0", nummer))
         TestDb.Execute("delete from buchvorgang where Typ = 'AR' and Nummer = @p0", nummer)
+
+        ' A receipt with an empty remark is no month receipt.
+        TestDb.Execute("delete from buchvorgang where Typ = 'AR' and Nummer = 97103")
+        Dim beleg As New Registrierkassa.Model.Beleg With {.Datum = Now, .FortlaufendeNummer = 97103, .Bemerkung = ""}
+        TestDb.MitMeldungenSchliessen(Sub() SyveMex.ModulePOSPrinter.BelegErstellt(Nothing, New Registrierkassa.BelegEventArgs(beleg)))
+        Assert.Equal(0L, TestDb.Scalar("select count(*) from buchvorgang where Typ = 'AR' and Nummer = 97103"))
     End Sub
 
     <Fact>

@@ -117,9 +117,8 @@ Module ModulePOSPrinter
 
         If FunctionsDB.IsNull(beleg.Bemerkung) Then Exit Sub
 
-        ' True when Bemerkung is "Monatsbeleg" or any part of it, such as "Monat". A longer text
-        ' that contains "Monatsbeleg" does not match.
-        If ("Monatsbeleg".Contains(beleg.Bemerkung)) Then
+        ' True when Bemerkung contains "Monatsbeleg". An empty or other remark does not match.
+        If (beleg.Bemerkung.Contains("Monatsbeleg")) Then
             Dim ta As New dsVorgaengeTableAdapters.buchvorgangTableAdapter
             Dim ds As New dsVorgaenge
             Dim row As dsVorgaenge.buchvorgangRow = ds.buchvorgang.NewRow
@@ -172,8 +171,8 @@ Module ModulePOSPrinter
 
         While rs.Read
             ' The VAT rate is a whole percent taken from net and gross, e.g. gross 12.00 and net
-            ' 10.00 give 20. A net price of zero throws. Math.Round rounds halves to even.
-            Dim mwSt As Object = Math.Round(100 * (rs.GetDecimal("Preis_Brutto") - rs.GetDecimal("Preis_Netto")) / rs.GetDecimal("Preis_Netto"), 0)
+            ' 10.00 give 20. A net price of zero, a free item, gives 0. Math.Round rounds halves to even.
+            Dim mwSt As Object = If(rs.GetDecimal("Preis_Netto") = 0, 0, Math.Round(100 * (rs.GetDecimal("Preis_Brutto") - rs.GetDecimal("Preis_Netto")) / rs.GetDecimal("Preis_Netto"), 0))
             newBeleg.AddPosition(New Registrierkassa.Model.Position(rs.GetInt32("ID"), rs.GetString("Bezeichnung"), rs.GetDecimal("Preis_Netto"), rs.GetDecimal("Stk"), mwSt))
 
         End While
